@@ -1,0 +1,6 @@
+Namespace Demo
+Partial Public Class Form1
+	Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace
