@@ -37,7 +37,7 @@ namespace Comrade.FreeShapeGauge {
 			// A control without a GaugeStyle property is treated as circular.
 			gaugeStyle = (pd == null) ? GaugeStyle.Circular : (GaugeStyle) pd.GetValue(Control);
 			//
-			if(screenDesign != ScreenDesign.Default && gaugeStyle != GaugeStyle.Default) {
+			if(screenDesign != ScreenDesign.Default && gaugeStyle != GaugeStyle.Base) {
 				doDesign = true;
 				//
 				pdPivod = pdc.Find("Pivot", false);
