@@ -340,7 +340,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeOldFasionPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeOldFasionPointer.Controls.Add(Me.freeShapeGaugeOldFasionPin)
-        Me.freeShapeGaugeOldFasionPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeOldFasionPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeOldFasionPointer.Image = CType(resources.GetObject("freeShapeGaugeOldFasionPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeOldFasionPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeOldFasionPointer.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
@@ -428,7 +428,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeDoubleLeftPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeDoubleLeftPointer.Controls.Add(Me.freeShapeGaugeDoubleRightPointer)
-        Me.freeShapeGaugeDoubleLeftPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeDoubleLeftPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDoubleLeftPointer.Image = CType(resources.GetObject("freeShapeGaugeDoubleLeftPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDoubleLeftPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDoubleLeftPointer.Maximum = New Decimal(New Integer() {40, 0, 0, 0})
@@ -446,7 +446,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeDoubleRightPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeDoubleRightPointer.Controls.Add(Me.freeShapeGaugeDoubleFrame)
-        Me.freeShapeGaugeDoubleRightPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeDoubleRightPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDoubleRightPointer.Image = CType(resources.GetObject("freeShapeGaugeDoubleRightPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDoubleRightPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDoubleRightPointer.Maximum = New Decimal(New Integer() {40, 0, 0, 0})
@@ -565,7 +565,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeTripleLowerPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeTripleLowerPointer.Controls.Add(Me.freeShapeGaugeTripleLeftPointer)
-        Me.freeShapeGaugeTripleLowerPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeTripleLowerPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeTripleLowerPointer.Image = CType(resources.GetObject("freeShapeGaugeTripleLowerPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeTripleLowerPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeTripleLowerPointer.Maximum = New Decimal(New Integer() {1, 0, 0, 0})
@@ -583,7 +583,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeTripleLeftPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeTripleLeftPointer.Controls.Add(Me.freeShapeGaugeTripleRightPointer)
-        Me.freeShapeGaugeTripleLeftPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeTripleLeftPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeTripleLeftPointer.Image = CType(resources.GetObject("freeShapeGaugeTripleLeftPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeTripleLeftPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeTripleLeftPointer.Maximum = New Decimal(New Integer() {90, 0, 0, 0})
@@ -601,7 +601,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeTripleRightPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeTripleRightPointer.Controls.Add(Me.freeShapeGaugeTripleFrame)
-        Me.freeShapeGaugeTripleRightPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeTripleRightPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeTripleRightPointer.Image = CType(resources.GetObject("freeShapeGaugeTripleRightPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeTripleRightPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeTripleRightPointer.Maximum = New Decimal(New Integer() {90, 0, 0, 0})
@@ -793,7 +793,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeCrossGreenPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeCrossGreenPointer.Controls.Add(Me.freeShapeGaugeCrossYellowPointer)
-        Me.freeShapeGaugeCrossGreenPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeCrossGreenPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeCrossGreenPointer.Image = CType(resources.GetObject("freeShapeGaugeCrossGreenPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeCrossGreenPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeCrossGreenPointer.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -811,7 +811,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeCrossYellowPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeCrossYellowPointer.Controls.Add(Me.freeShapeGaugeCrossFrame)
-        Me.freeShapeGaugeCrossYellowPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeCrossYellowPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeCrossYellowPointer.Image = CType(resources.GetObject("freeShapeGaugeCrossYellowPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeCrossYellowPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeCrossYellowPointer.Maximum = New Decimal(New Integer() {70, 0, 0, 0})
@@ -1120,7 +1120,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeWatchDayHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeWatchDayHand.Controls.Add(Me.freeShapeGaugeWatchMonthHand)
-        Me.freeShapeGaugeWatchDayHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeWatchDayHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeWatchDayHand.Image = CType(resources.GetObject("freeShapeGaugeWatchDayHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeWatchDayHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeWatchDayHand.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
@@ -1136,7 +1136,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeWatchMonthHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeWatchMonthHand.Controls.Add(Me.freeShapeGaugeWatchSecondHand)
-        Me.freeShapeGaugeWatchMonthHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeWatchMonthHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeWatchMonthHand.Image = CType(resources.GetObject("freeShapeGaugeWatchMonthHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeWatchMonthHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeWatchMonthHand.Maximum = New Decimal(New Integer() {12, 0, 0, 0})
@@ -1152,7 +1152,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeWatchSecondHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeWatchSecondHand.Controls.Add(Me.freeShapeGaugeWatchOthersCatch)
-        Me.freeShapeGaugeWatchSecondHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeWatchSecondHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeWatchSecondHand.Image = CType(resources.GetObject("freeShapeGaugeWatchSecondHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeWatchSecondHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeWatchSecondHand.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -1180,7 +1180,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeWatchHourHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeWatchHourHand.Controls.Add(Me.freeShapeGaugeWatchMinuteHand)
-        Me.freeShapeGaugeWatchHourHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeWatchHourHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeWatchHourHand.Image = CType(resources.GetObject("freeShapeGaugeWatchHourHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeWatchHourHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeWatchHourHand.Maximum = New Decimal(New Integer() {12, 0, 0, 0})
@@ -1197,7 +1197,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeWatchMinuteHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeWatchMinuteHand.Controls.Add(Me.freeShapeGaugeWatchWatchCatch)
-        Me.freeShapeGaugeWatchMinuteHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeWatchMinuteHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeWatchMinuteHand.Image = CType(resources.GetObject("freeShapeGaugeWatchMinuteHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeWatchMinuteHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeWatchMinuteHand.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -1830,7 +1830,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeSemicircleGaugeOff.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeSemicircleGaugeOff.Controls.Add(Me.freeShapeGaugeSemicircleFrame)
-        Me.freeShapeGaugeSemicircleGaugeOff.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeSemicircleGaugeOff.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeSemicircleGaugeOff.Image = CType(resources.GetObject("freeShapeGaugeSemicircleGaugeOff.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeSemicircleGaugeOff.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeSemicircleGaugeOff.Maximum = New Decimal(New Integer() {18, 0, 0, 0})

@@ -6,27 +6,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' VB arrays are declared by upper bound, not by length, so (5) gives indices 0 through 5,
-    ''' six slots in all. Every slot starts as Nothing until a control is stored in it, so any
-    ''' loop over the full array must skip Nothing entries.
-    ''' </summary>
-    Private pictureBoxRotaryPointers(5) As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Upper bound 2 gives three slots, indices 0 to 2. Slots never assigned stay Nothing.
-    ''' </summary>
-    Private pictureBoxCrossBases(2) As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Upper bound 4 gives five slots, indices 0 to 4. A lookup by a tens digit must stay
-    ''' within that range or it throws IndexOutOfRangeException.
-    ''' </summary>
-    Private pictureBoxWatchDay10s(4) As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Upper bound 10 gives eleven slots, indices 0 to 10. A units digit from 0 to 9 always
-    ''' falls inside the bounds.
-    ''' </summary>
-    Private pictureBoxWatchDay1s(10) As System.Windows.Forms.PictureBox
-
-    ''' <summary>
     ''' The main entry point for the application.
     ''' </summary>
     <STAThread()> _

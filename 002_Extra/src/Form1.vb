@@ -189,24 +189,4 @@ Partial Class Form1
     ''' </summary>
     Dim formLoaded As Boolean = False
 
-    ''' <summary>
-    ''' InitializeComponent creates every control listed above. None of the WithEvents fields can be
-    ''' used before it returns, so any added setup must come after the call.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-    End Sub
-
-    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' disposing is True only for an explicit Dispose call, not from the finalizer. The
-        ' components container is disposed only then, and only if it was ever assigned.
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
-        End If
-        ' This must run on both paths, so the base form always releases its own resources even
-        ' when components is Nothing.
-        MyBase.Dispose(disposing)
-    End Sub
-
 End Class
