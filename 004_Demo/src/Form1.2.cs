@@ -385,7 +385,7 @@ namespace Demo
             this.freeShapeSliderForSemiCircular.Size = new System.Drawing.Size(248, 24);
             this.freeShapeSliderForSemiCircular.TabIndex = 5;
             this.freeShapeSliderForSemiCircular.Text = "freeShapeSliderForSemiCircular";
-            this.freeShapeSliderForSemiCircular.ZyxCode = ((long)(1970118694));
+            this.freeShapeSliderForSemiCircular.ZyxCode = ((int)(1970118694));
             this.freeShapeSliderForSemiCircular.ZyxData = ((long)(632436782362453904));
             this.freeShapeSliderForSemiCircular.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeSliderForSemiCircular_ValueChanged);
             // 
@@ -397,14 +397,14 @@ namespace Demo
             this.freeShapeGaugeSemiCircularBase.Name = "freeShapeGaugeSemiCircularBase";
             this.freeShapeGaugeSemiCircularBase.Size = new System.Drawing.Size(253, 126);
             this.freeShapeGaugeSemiCircularBase.TabIndex = 52;
-            this.freeShapeGaugeSemiCircularBase.ZyxCode = ((long)(25140977));
+            this.freeShapeGaugeSemiCircularBase.ZyxCode = ((int)(25140977));
             this.freeShapeGaugeSemiCircularBase.ZyxData = ((long)(632436782362554048));
             // 
             // freeShapeGaugeSemiCircularPointer
             // 
             this.freeShapeGaugeSemiCircularPointer.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeSemiCircularPointer.Controls.Add(this.freeShapeGaugeSemiCircularGlass);
-            this.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeSemiCircularPointer.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeSemiCircularPointer.Image")));
             this.freeShapeGaugeSemiCircularPointer.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeSemiCircularPointer.Maximum = new decimal(new int[] {
@@ -418,7 +418,7 @@ namespace Demo
             this.freeShapeGaugeSemiCircularPointer.ScreenMinimum = -67F;
             this.freeShapeGaugeSemiCircularPointer.Size = new System.Drawing.Size(252, 240);
             this.freeShapeGaugeSemiCircularPointer.TabIndex = 0;
-            this.freeShapeGaugeSemiCircularPointer.ZyxCode = ((long)(693502598));
+            this.freeShapeGaugeSemiCircularPointer.ZyxCode = ((int)(693502598));
             this.freeShapeGaugeSemiCircularPointer.ZyxData = ((long)(632436782362554048));
             // 
             // freeShapeGaugeSemiCircularGlass
@@ -429,7 +429,7 @@ namespace Demo
             this.freeShapeGaugeSemiCircularGlass.Name = "freeShapeGaugeSemiCircularGlass";
             this.freeShapeGaugeSemiCircularGlass.Size = new System.Drawing.Size(253, 126);
             this.freeShapeGaugeSemiCircularGlass.TabIndex = 53;
-            this.freeShapeGaugeSemiCircularGlass.ZyxCode = ((long)(25140977));
+            this.freeShapeGaugeSemiCircularGlass.ZyxCode = ((int)(25140977));
             this.freeShapeGaugeSemiCircularGlass.ZyxData = ((long)(632436782362554048));
             // 
             // freeShapeGaugeSemiCircularFrame
@@ -440,7 +440,7 @@ namespace Demo
             this.freeShapeGaugeSemiCircularFrame.Name = "freeShapeGaugeSemiCircularFrame";
             this.freeShapeGaugeSemiCircularFrame.Size = new System.Drawing.Size(253, 126);
             this.freeShapeGaugeSemiCircularFrame.TabIndex = 0;
-            this.freeShapeGaugeSemiCircularFrame.ZyxCode = ((long)(25140977));
+            this.freeShapeGaugeSemiCircularFrame.ZyxCode = ((int)(25140977));
             this.freeShapeGaugeSemiCircularFrame.ZyxData = ((long)(632436782362554048));
             // 
             // labelSemiCircularGlass
@@ -766,7 +766,7 @@ namespace Demo
             this.freeShapeSliderForHorizontalSolo.Size = new System.Drawing.Size(255, 20);
             this.freeShapeSliderForHorizontalSolo.TabIndex = 57;
             this.freeShapeSliderForHorizontalSolo.UseButtons = false;
-            this.freeShapeSliderForHorizontalSolo.ZyxCode = ((long)(422751564));
+            this.freeShapeSliderForHorizontalSolo.ZyxCode = ((int)(422751564));
             this.freeShapeSliderForHorizontalSolo.ZyxData = ((long)(632436782384786016));
             this.freeShapeSliderForHorizontalSolo.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeSliderForHorizontalSolo_ValueChanged);
             // 
@@ -778,7 +778,7 @@ namespace Demo
             this.freeShapeGaugeHorizontalSliderBase.Name = "freeShapeGaugeHorizontalSliderBase";
             this.freeShapeGaugeHorizontalSliderBase.Size = new System.Drawing.Size(285, 48);
             this.freeShapeGaugeHorizontalSliderBase.TabIndex = 56;
-            this.freeShapeGaugeHorizontalSliderBase.ZyxCode = ((long)(192928522));
+            this.freeShapeGaugeHorizontalSliderBase.ZyxCode = ((int)(192928522));
             this.freeShapeGaugeHorizontalSliderBase.ZyxData = ((long)(632436782384886160));
             // 
             // freeShapeSliderForHorizontal
@@ -797,7 +797,7 @@ namespace Demo
             this.freeShapeSliderForHorizontal.Size = new System.Drawing.Size(255, 20);
             this.freeShapeSliderForHorizontal.TabIndex = 0;
             this.freeShapeSliderForHorizontal.UseButtons = false;
-            this.freeShapeSliderForHorizontal.ZyxCode = ((long)(422851708));
+            this.freeShapeSliderForHorizontal.ZyxCode = ((int)(422851708));
             this.freeShapeSliderForHorizontal.ZyxData = ((long)(632436782384886160));
             this.freeShapeSliderForHorizontal.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeSliderForHorizontal_ValueChanged);
             // 
@@ -809,14 +809,14 @@ namespace Demo
             this.freeShapeGaugeHorizontalBBase.Name = "freeShapeGaugeHorizontalBBase";
             this.freeShapeGaugeHorizontalBBase.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalBBase.TabIndex = 60;
-            this.freeShapeGaugeHorizontalBBase.ZyxCode = ((long)(1160346200));
+            this.freeShapeGaugeHorizontalBBase.ZyxCode = ((int)(1160346200));
             this.freeShapeGaugeHorizontalBBase.ZyxData = ((long)(632436782384986304));
             // 
             // freeShapeGaugeHorizontalBPointer
             // 
             this.freeShapeGaugeHorizontalBPointer.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeHorizontalBPointer.Controls.Add(this.freeShapeGaugeHorizontalBCover);
-            this.freeShapeGaugeHorizontalBPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.HorizontalPointer;
+            this.freeShapeGaugeHorizontalBPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Horizontal;
             this.freeShapeGaugeHorizontalBPointer.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeHorizontalBPointer.Image")));
             this.freeShapeGaugeHorizontalBPointer.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeHorizontalBPointer.Maximum = new decimal(new int[] {
@@ -830,7 +830,7 @@ namespace Demo
             this.freeShapeGaugeHorizontalBPointer.ScreenValue = 14F;
             this.freeShapeGaugeHorizontalBPointer.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalBPointer.TabIndex = 0;
-            this.freeShapeGaugeHorizontalBPointer.ZyxCode = ((long)(1160346200));
+            this.freeShapeGaugeHorizontalBPointer.ZyxCode = ((int)(1160346200));
             this.freeShapeGaugeHorizontalBPointer.ZyxData = ((long)(632436782384986304));
             // 
             // freeShapeGaugeHorizontalBCover
@@ -843,7 +843,7 @@ namespace Demo
             this.freeShapeGaugeHorizontalBCover.Name = "freeShapeGaugeHorizontalBCover";
             this.freeShapeGaugeHorizontalBCover.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalBCover.TabIndex = 0;
-            this.freeShapeGaugeHorizontalBCover.ZyxCode = ((long)(1160346200));
+            this.freeShapeGaugeHorizontalBCover.ZyxCode = ((int)(1160346200));
             this.freeShapeGaugeHorizontalBCover.ZyxData = ((long)(632436782384986304));
             // 
             // labelForHorizontalBPointerValue
@@ -876,14 +876,14 @@ namespace Demo
             this.freeShapeGaugeHorizontalABase.Name = "freeShapeGaugeHorizontalABase";
             this.freeShapeGaugeHorizontalABase.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalABase.TabIndex = 59;
-            this.freeShapeGaugeHorizontalABase.ZyxCode = ((long)(1160446344));
+            this.freeShapeGaugeHorizontalABase.ZyxCode = ((int)(1160446344));
             this.freeShapeGaugeHorizontalABase.ZyxData = ((long)(632436782385086448));
             // 
             // freeShapeGaugeHorizontalAPointer
             // 
             this.freeShapeGaugeHorizontalAPointer.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeHorizontalAPointer.Controls.Add(this.freeShapeGaugeHorizontalACover);
-            this.freeShapeGaugeHorizontalAPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.HorizontalPointer;
+            this.freeShapeGaugeHorizontalAPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Horizontal;
             this.freeShapeGaugeHorizontalAPointer.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeHorizontalAPointer.Image")));
             this.freeShapeGaugeHorizontalAPointer.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeHorizontalAPointer.Maximum = new decimal(new int[] {
@@ -897,7 +897,7 @@ namespace Demo
             this.freeShapeGaugeHorizontalAPointer.ScreenValue = 14F;
             this.freeShapeGaugeHorizontalAPointer.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalAPointer.TabIndex = 0;
-            this.freeShapeGaugeHorizontalAPointer.ZyxCode = ((long)(1160446344));
+            this.freeShapeGaugeHorizontalAPointer.ZyxCode = ((int)(1160446344));
             this.freeShapeGaugeHorizontalAPointer.ZyxData = ((long)(632436782385086448));
             // 
             // freeShapeGaugeHorizontalACover
@@ -910,7 +910,7 @@ namespace Demo
             this.freeShapeGaugeHorizontalACover.Name = "freeShapeGaugeHorizontalACover";
             this.freeShapeGaugeHorizontalACover.Size = new System.Drawing.Size(293, 148);
             this.freeShapeGaugeHorizontalACover.TabIndex = 0;
-            this.freeShapeGaugeHorizontalACover.ZyxCode = ((long)(1160446344));
+            this.freeShapeGaugeHorizontalACover.ZyxCode = ((int)(1160446344));
             this.freeShapeGaugeHorizontalACover.ZyxData = ((long)(632436782385086448));
             // 
             // labelForHorizontalAPointerValue
@@ -1195,7 +1195,7 @@ namespace Demo
             this.freeShapeGaugeJogDialBase.Name = "freeShapeGaugeJogDialBase";
             this.freeShapeGaugeJogDialBase.Size = new System.Drawing.Size(211, 211);
             this.freeShapeGaugeJogDialBase.TabIndex = 57;
-            this.freeShapeGaugeJogDialBase.ZyxCode = ((long)(74031462));
+            this.freeShapeGaugeJogDialBase.ZyxCode = ((int)(74031462));
             this.freeShapeGaugeJogDialBase.ZyxData = ((long)(632436782401910640));
             // 
             // labelForJogDialTurnAngle
@@ -1238,7 +1238,7 @@ namespace Demo
             this.freeShapeJogDial.Size = new System.Drawing.Size(211, 211);
             this.freeShapeJogDial.TabIndex = 0;
             this.freeShapeJogDial.Text = "freeShapeJogDial";
-            this.freeShapeJogDial.ZyxCode = ((long)(72629446));
+            this.freeShapeJogDial.ZyxCode = ((int)(72629446));
             this.freeShapeJogDial.ZyxData = ((long)(632436782400508624));
             this.freeShapeJogDial.Turn += new Comrade.FreeShapeGauge.TurnEventHandler(this.freeShapeJogDial_Turn);
             this.freeShapeJogDial.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeJogDial_ValueChanged);
@@ -1252,7 +1252,7 @@ namespace Demo
             this.freeShapeGaugeDialBase.Name = "freeShapeGaugeDialBase";
             this.freeShapeGaugeDialBase.Size = new System.Drawing.Size(211, 211);
             this.freeShapeGaugeDialBase.TabIndex = 56;
-            this.freeShapeGaugeDialBase.ZyxCode = ((long)(74532182));
+            this.freeShapeGaugeDialBase.ZyxCode = ((int)(74532182));
             this.freeShapeGaugeDialBase.ZyxData = ((long)(632436782402411360));
             // 
             // labelForDial
@@ -1286,7 +1286,7 @@ namespace Demo
             this.freeShapeDial.ScreenValue = -90F;
             this.freeShapeDial.Size = new System.Drawing.Size(211, 211);
             this.freeShapeDial.TabIndex = 0;
-            this.freeShapeDial.ZyxCode = ((long)(74031462));
+            this.freeShapeDial.ZyxCode = ((int)(74031462));
             this.freeShapeDial.ZyxData = ((long)(632436782401910640));
             this.freeShapeDial.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeDial_ValueChanged);
             // 
@@ -1517,7 +1517,7 @@ namespace Demo
             this.freeShapeSliderForVertical.Size = new System.Drawing.Size(38, 376);
             this.freeShapeSliderForVertical.TabIndex = 60;
             this.freeShapeSliderForVertical.Text = "freeShapeSlider3";
-            this.freeShapeSliderForVertical.ZyxCode = ((long)(126775388));
+            this.freeShapeSliderForVertical.ZyxCode = ((int)(126775388));
             this.freeShapeSliderForVertical.ZyxData = ((long)(632436782416431520));
             this.freeShapeSliderForVertical.ValueChanged += new Comrade.FreeShapeGauge.ValueChangedEventHandler(this.freeShapeSliderForVertical_ValueChanged);
             // 
@@ -1529,14 +1529,14 @@ namespace Demo
             this.freeShapeGaugeVerticalBase.Name = "freeShapeGaugeVerticalBase";
             this.freeShapeGaugeVerticalBase.Size = new System.Drawing.Size(84, 330);
             this.freeShapeGaugeVerticalBase.TabIndex = 61;
-            this.freeShapeGaugeVerticalBase.ZyxCode = ((long)(243954296));
+            this.freeShapeGaugeVerticalBase.ZyxCode = ((int)(243954296));
             this.freeShapeGaugeVerticalBase.ZyxData = ((long)(632436782416531664));
             // 
             // freeShapeGaugeVerticalPointer
             // 
             this.freeShapeGaugeVerticalPointer.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeVerticalPointer.Controls.Add(this.freeShapeGaugeVerticalFrame);
-            this.freeShapeGaugeVerticalPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.VerticalPointer;
+            this.freeShapeGaugeVerticalPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Vertical;
             this.freeShapeGaugeVerticalPointer.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeVerticalPointer.Image")));
             this.freeShapeGaugeVerticalPointer.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeVerticalPointer.Maximum = new decimal(new int[] {
@@ -1553,7 +1553,7 @@ namespace Demo
             this.freeShapeGaugeVerticalPointer.ScreenMaximum = 290F;
             this.freeShapeGaugeVerticalPointer.Size = new System.Drawing.Size(84, 330);
             this.freeShapeGaugeVerticalPointer.TabIndex = 0;
-            this.freeShapeGaugeVerticalPointer.ZyxCode = ((long)(243954296));
+            this.freeShapeGaugeVerticalPointer.ZyxCode = ((int)(243954296));
             this.freeShapeGaugeVerticalPointer.ZyxData = ((long)(632436782416531664));
             // 
             // freeShapeGaugeVerticalFrame
@@ -1565,7 +1565,7 @@ namespace Demo
             this.freeShapeGaugeVerticalFrame.Name = "freeShapeGaugeVerticalFrame";
             this.freeShapeGaugeVerticalFrame.Size = new System.Drawing.Size(84, 330);
             this.freeShapeGaugeVerticalFrame.TabIndex = 0;
-            this.freeShapeGaugeVerticalFrame.ZyxCode = ((long)(243954296));
+            this.freeShapeGaugeVerticalFrame.ZyxCode = ((int)(243954296));
             this.freeShapeGaugeVerticalFrame.ZyxData = ((long)(632436782416531664));
             // 
             // labelForVerticalPointerValue
@@ -1873,14 +1873,14 @@ namespace Demo
             this.freeShapeGaugeClockBase.Name = "freeShapeGaugeClockBase";
             this.freeShapeGaugeClockBase.Size = new System.Drawing.Size(224, 225);
             this.freeShapeGaugeClockBase.TabIndex = 63;
-            this.freeShapeGaugeClockBase.ZyxCode = ((long)(432201528));
+            this.freeShapeGaugeClockBase.ZyxCode = ((int)(432201528));
             this.freeShapeGaugeClockBase.ZyxData = ((long)(632436782434056864));
             // 
             // freeShapeGaugeClockSecond
             // 
             this.freeShapeGaugeClockSecond.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeClockSecond.Controls.Add(this.freeShapeGaugeClockHour);
-            this.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeClockSecond.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeClockSecond.Image")));
             this.freeShapeGaugeClockSecond.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeClockSecond.Maximum = new decimal(new int[] {
@@ -1893,14 +1893,14 @@ namespace Demo
             this.freeShapeGaugeClockSecond.ScreenMaximum = 360F;
             this.freeShapeGaugeClockSecond.Size = new System.Drawing.Size(224, 225);
             this.freeShapeGaugeClockSecond.TabIndex = 1;
-            this.freeShapeGaugeClockSecond.ZyxCode = ((long)(432201528));
+            this.freeShapeGaugeClockSecond.ZyxCode = ((int)(432201528));
             this.freeShapeGaugeClockSecond.ZyxData = ((long)(632436782434056864));
             // 
             // freeShapeGaugeClockHour
             // 
             this.freeShapeGaugeClockHour.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeClockHour.Controls.Add(this.freeShapeGaugeClockMinute);
-            this.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeClockHour.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeClockHour.Image")));
             this.freeShapeGaugeClockHour.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeClockHour.Maximum = new decimal(new int[] {
@@ -1918,14 +1918,14 @@ namespace Demo
             this.freeShapeGaugeClockHour.ScreenMaximum = 360F;
             this.freeShapeGaugeClockHour.Size = new System.Drawing.Size(224, 225);
             this.freeShapeGaugeClockHour.TabIndex = 0;
-            this.freeShapeGaugeClockHour.ZyxCode = ((long)(432201528));
+            this.freeShapeGaugeClockHour.ZyxCode = ((int)(432201528));
             this.freeShapeGaugeClockHour.ZyxData = ((long)(632436782434056864));
             // 
             // freeShapeGaugeClockMinute
             // 
             this.freeShapeGaugeClockMinute.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeClockMinute.Controls.Add(this.freeShapeGaugeClockGlass);
-            this.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeClockMinute.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeClockMinute.Image")));
             this.freeShapeGaugeClockMinute.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeClockMinute.Maximum = new decimal(new int[] {
@@ -1943,7 +1943,7 @@ namespace Demo
             this.freeShapeGaugeClockMinute.ScreenMaximum = 360F;
             this.freeShapeGaugeClockMinute.Size = new System.Drawing.Size(224, 225);
             this.freeShapeGaugeClockMinute.TabIndex = 1;
-            this.freeShapeGaugeClockMinute.ZyxCode = ((long)(432201528));
+            this.freeShapeGaugeClockMinute.ZyxCode = ((int)(432201528));
             this.freeShapeGaugeClockMinute.ZyxData = ((long)(632436782434056864));
             // 
             // freeShapeGaugeClockGlass
@@ -1954,7 +1954,7 @@ namespace Demo
             this.freeShapeGaugeClockGlass.Name = "freeShapeGaugeClockGlass";
             this.freeShapeGaugeClockGlass.Size = new System.Drawing.Size(224, 225);
             this.freeShapeGaugeClockGlass.TabIndex = 0;
-            this.freeShapeGaugeClockGlass.ZyxCode = ((long)(432201528));
+            this.freeShapeGaugeClockGlass.ZyxCode = ((int)(432201528));
             this.freeShapeGaugeClockGlass.ZyxData = ((long)(632436782434056864));
             // 
             // labelClock
@@ -2044,13 +2044,13 @@ namespace Demo
             this.freeShapeGaugeCircularBase.Name = "freeShapeGaugeCircularBase";
             this.freeShapeGaugeCircularBase.Size = new System.Drawing.Size(191, 191);
             this.freeShapeGaugeCircularBase.TabIndex = 64;
-            this.freeShapeGaugeCircularBase.ZyxCode = ((long)(444775184));
+            this.freeShapeGaugeCircularBase.ZyxCode = ((int)(444775184));
             this.freeShapeGaugeCircularBase.ZyxData = ((long)(632436782440265792));
             // 
             // freeShapeGaugeCircularPointer
             // 
             this.freeShapeGaugeCircularPointer.BackColor = System.Drawing.Color.Transparent;
-            this.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeCircularPointer.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeCircularPointer.Image")));
             this.freeShapeGaugeCircularPointer.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeCircularPointer.Maximum = new decimal(new int[] {
@@ -2069,7 +2069,7 @@ namespace Demo
             this.freeShapeGaugeCircularPointer.ScreenMinimum = -136F;
             this.freeShapeGaugeCircularPointer.Size = new System.Drawing.Size(191, 191);
             this.freeShapeGaugeCircularPointer.TabIndex = 0;
-            this.freeShapeGaugeCircularPointer.ZyxCode = ((long)(444775184));
+            this.freeShapeGaugeCircularPointer.ZyxCode = ((int)(444775184));
             this.freeShapeGaugeCircularPointer.ZyxData = ((long)(632436782440265792));
             // 
             // labelCircularGauge
@@ -2149,14 +2149,14 @@ namespace Demo
             this.freeShapeGaugeDualBase.Name = "freeShapeGaugeDualBase";
             this.freeShapeGaugeDualBase.Size = new System.Drawing.Size(201, 161);
             this.freeShapeGaugeDualBase.TabIndex = 62;
-            this.freeShapeGaugeDualBase.ZyxCode = ((long)(861339392));
+            this.freeShapeGaugeDualBase.ZyxCode = ((int)(861339392));
             this.freeShapeGaugeDualBase.ZyxData = ((long)(632436782444471840));
             // 
             // freeShapeGaugeDualLeftHand
             // 
             this.freeShapeGaugeDualLeftHand.BackColor = System.Drawing.Color.Transparent;
             this.freeShapeGaugeDualLeftHand.Controls.Add(this.freeShapeGaugeDualRightHand);
-            this.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeDualLeftHand.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeDualLeftHand.Image")));
             this.freeShapeGaugeDualLeftHand.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeDualLeftHand.Maximum = new decimal(new int[] {
@@ -2170,13 +2170,13 @@ namespace Demo
             this.freeShapeGaugeDualLeftHand.ScreenMinimum = -30F;
             this.freeShapeGaugeDualLeftHand.Size = new System.Drawing.Size(201, 161);
             this.freeShapeGaugeDualLeftHand.TabIndex = 0;
-            this.freeShapeGaugeDualLeftHand.ZyxCode = ((long)(861339392));
+            this.freeShapeGaugeDualLeftHand.ZyxCode = ((int)(861339392));
             this.freeShapeGaugeDualLeftHand.ZyxData = ((long)(632436782444471840));
             // 
             // freeShapeGaugeDualRightHand
             // 
             this.freeShapeGaugeDualRightHand.Controls.Add(this.freeShapeGaugeDualAxes);
-            this.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.AngularPointer;
+            this.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular;
             this.freeShapeGaugeDualRightHand.Image = ((System.Drawing.Bitmap)(resources.GetObject("freeShapeGaugeDualRightHand.Image")));
             this.freeShapeGaugeDualRightHand.Location = new System.Drawing.Point(0, 0);
             this.freeShapeGaugeDualRightHand.Maximum = new decimal(new int[] {
@@ -2195,7 +2195,7 @@ namespace Demo
             0,
             0,
             0});
-            this.freeShapeGaugeDualRightHand.ZyxCode = ((long)(861339392));
+            this.freeShapeGaugeDualRightHand.ZyxCode = ((int)(861339392));
             this.freeShapeGaugeDualRightHand.ZyxData = ((long)(632436782444471840));
             // 
             // freeShapeGaugeDualAxes
@@ -2206,7 +2206,7 @@ namespace Demo
             this.freeShapeGaugeDualAxes.Name = "freeShapeGaugeDualAxes";
             this.freeShapeGaugeDualAxes.Size = new System.Drawing.Size(201, 161);
             this.freeShapeGaugeDualAxes.TabIndex = 0;
-            this.freeShapeGaugeDualAxes.ZyxCode = ((long)(861339392));
+            this.freeShapeGaugeDualAxes.ZyxCode = ((int)(861339392));
             this.freeShapeGaugeDualAxes.ZyxData = ((long)(632436782444471840));
             // 
             // freeShapeGaugeDualGlass
@@ -2216,7 +2216,7 @@ namespace Demo
             this.freeShapeGaugeDualGlass.Name = "freeShapeGaugeDualGlass";
             this.freeShapeGaugeDualGlass.Size = new System.Drawing.Size(201, 161);
             this.freeShapeGaugeDualGlass.TabIndex = 0;
-            this.freeShapeGaugeDualGlass.ZyxCode = ((long)(861339392));
+            this.freeShapeGaugeDualGlass.ZyxCode = ((int)(861339392));
             this.freeShapeGaugeDualGlass.ZyxData = ((long)(632436782444471840));
             // 
             // pictureBoxDualGlass

@@ -450,7 +450,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeSemiCircularPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeSemiCircularPointer.Controls.Add(Me.freeShapeGaugeSemiCircularGlass)
-        Me.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeSemiCircularPointer.Image = CType(resources.GetObject("freeShapeGaugeSemiCircularPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeSemiCircularPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeSemiCircularPointer.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -849,7 +849,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeHorizontalBPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeHorizontalBPointer.Controls.Add(Me.freeShapeGaugeHorizontalBCover)
-        Me.freeShapeGaugeHorizontalBPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Right
+        Me.freeShapeGaugeHorizontalBPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Horizontal
         Me.freeShapeGaugeHorizontalBPointer.Image = CType(resources.GetObject("freeShapeGaugeHorizontalBPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeHorizontalBPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeHorizontalBPointer.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -912,7 +912,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeHorizontalAPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeHorizontalAPointer.Controls.Add(Me.freeShapeGaugeHorizontalACover)
-        Me.freeShapeGaugeHorizontalAPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Right
+        Me.freeShapeGaugeHorizontalAPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Horizontal
         Me.freeShapeGaugeHorizontalAPointer.Image = CType(resources.GetObject("freeShapeGaugeHorizontalAPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeHorizontalAPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeHorizontalAPointer.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -1597,7 +1597,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeVerticalPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeVerticalPointer.Controls.Add(Me.freeShapeGaugeVerticalFrame)
-        Me.freeShapeGaugeVerticalPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Up
+        Me.freeShapeGaugeVerticalPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Vertical
         Me.freeShapeGaugeVerticalPointer.Image = CType(resources.GetObject("freeShapeGaugeVerticalPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeVerticalPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeVerticalPointer.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
@@ -1876,7 +1876,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeClockSecond.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockSecond.Controls.Add(Me.freeShapeGaugeClockHour)
-        Me.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockSecond.Image = CType(resources.GetObject("freeShapeGaugeClockSecond.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockSecond.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockSecond.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -1892,7 +1892,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeClockHour.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockHour.Controls.Add(Me.freeShapeGaugeClockMinute)
-        Me.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockHour.Image = CType(resources.GetObject("freeShapeGaugeClockHour.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockHour.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockHour.Maximum = New Decimal(New Integer() {12, 0, 0, 0})
@@ -1909,7 +1909,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeClockMinute.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockMinute.Controls.Add(Me.freeShapeGaugeClockGlass)
-        Me.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockMinute.Image = CType(resources.GetObject("freeShapeGaugeClockMinute.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockMinute.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockMinute.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -2026,7 +2026,7 @@ Partial Public Class Form1
         'freeShapeGaugeCircularPointer
         '
         Me.freeShapeGaugeCircularPointer.BackColor = System.Drawing.Color.Transparent
-        Me.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeCircularPointer.Image = CType(resources.GetObject("freeShapeGaugeCircularPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeCircularPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeCircularPointer.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -2115,7 +2115,7 @@ Partial Public Class Form1
         '
         Me.freeShapeGaugeDualLeftHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeDualLeftHand.Controls.Add(Me.freeShapeGaugeDualRightHand)
-        Me.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDualLeftHand.Image = CType(resources.GetObject("freeShapeGaugeDualLeftHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDualLeftHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDualLeftHand.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -2131,7 +2131,7 @@ Partial Public Class Form1
         'freeShapeGaugeDualRightHand
         '
         Me.freeShapeGaugeDualRightHand.Controls.Add(Me.freeShapeGaugeDualAxes)
-        Me.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Pointer
+        Me.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDualRightHand.Image = CType(resources.GetObject("freeShapeGaugeDualRightHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDualRightHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDualRightHand.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
