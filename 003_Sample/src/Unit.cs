@@ -36,7 +36,13 @@ namespace Project1
 		[STAThread()]
 		public static void Project1()
 		{
-			System.Windows.Forms.Application.Run(new Sample.TWinForm1());
+			System.Windows.Forms.Application.Run(new Sample.Form1());
+		}
+
+		[STAThread()]
+		public static void Main()
+		{
+			Project1();
 		}
 	}
 }

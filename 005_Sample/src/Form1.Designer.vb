@@ -373,7 +373,7 @@ Partial Class Form1
         '
         Me.freeShapeGaugeSemiCircularPointer.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeSemiCircularPointer.Controls.Add(Me.freeShapeGaugeSemiCircularGlass)
-        Me.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeSemiCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeSemiCircularPointer.Image = CType(resources.GetObject("freeShapeGaugeSemiCircularPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeSemiCircularPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeSemiCircularPointer.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -533,7 +533,7 @@ Partial Class Form1
         '
         Me.freeShapeGaugeDualLeftHand.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeDualLeftHand.Controls.Add(Me.freeShapeGaugeDualRightHand)
-        Me.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeDualLeftHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDualLeftHand.Image = CType(resources.GetObject("freeShapeGaugeDualLeftHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDualLeftHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDualLeftHand.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -549,7 +549,7 @@ Partial Class Form1
         'freeShapeGaugeDualRightHand
         '
         Me.freeShapeGaugeDualRightHand.Controls.Add(Me.freeShapeGaugeDualAxes)
-        Me.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeDualRightHand.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeDualRightHand.Image = CType(resources.GetObject("freeShapeGaugeDualRightHand.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeDualRightHand.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeDualRightHand.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
@@ -751,7 +751,7 @@ Partial Class Form1
         '
         Me.freeShapeGaugeClockSecond.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockSecond.Controls.Add(Me.freeShapeGaugeClockHour)
-        Me.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeClockSecond.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockSecond.Image = CType(resources.GetObject("freeShapeGaugeClockSecond.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockSecond.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockSecond.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -767,7 +767,7 @@ Partial Class Form1
         '
         Me.freeShapeGaugeClockHour.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockHour.Controls.Add(Me.freeShapeGaugeClockMinute)
-        Me.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeClockHour.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockHour.Image = CType(resources.GetObject("freeShapeGaugeClockHour.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockHour.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockHour.Maximum = New Decimal(New Integer() {12, 0, 0, 0})
@@ -784,7 +784,7 @@ Partial Class Form1
         '
         Me.freeShapeGaugeClockMinute.BackColor = System.Drawing.Color.Transparent
         Me.freeShapeGaugeClockMinute.Controls.Add(Me.freeShapeGaugeClockGlass)
-        Me.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeClockMinute.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeClockMinute.Image = CType(resources.GetObject("freeShapeGaugeClockMinute.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeClockMinute.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeClockMinute.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
@@ -822,7 +822,7 @@ Partial Class Form1
         'freeShapeGaugeCircularPointer
         '
         Me.freeShapeGaugeCircularPointer.BackColor = System.Drawing.Color.Transparent
-        Me.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Rotation
+        Me.freeShapeGaugeCircularPointer.GaugeStyle = Comrade.FreeShapeGauge.GaugeStyle.Circular
         Me.freeShapeGaugeCircularPointer.Image = CType(resources.GetObject("freeShapeGaugeCircularPointer.Image"), System.Drawing.Bitmap)
         Me.freeShapeGaugeCircularPointer.Location = New System.Drawing.Point(0, 0)
         Me.freeShapeGaugeCircularPointer.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
