@@ -16,17 +16,46 @@ namespace CSharpTests {
 		readonly System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer { Interval = 50 };
 		readonly Form form = new Form();
 		public int Count;
+		Action<Form> onShown;
 		public Notices() {
 			timer.Tick += delegate {
 				foreach(Form open in Application.OpenForms) {
 					if(open.Modal && open.GetType().Name == "MessageBoxForm") {
 						++Count;
 						open.Close();
-						break;
+						return;
+					}
+				}
+				foreach(Form open in Application.OpenForms) {
+					if(onShown != null && open != form && open.Visible && open.Created) {
+						Action<Form> check = onShown;
+						onShown = null;
+						check(open);
+						open.Close();
+						return;
 					}
 				}
 			};
 			timer.Start();
+		}
+		/// <summary>Runs a program from its Main; once its window is open, checks it and closes it.</summary>
+		public void Start(Action main, Action<Form> check) {
+			onShown = check;
+			main();
+			Assert.Null(onShown);
+		}
+		/// <summary>A part of a program's form, by its name in the designer code.</summary>
+		public static T Part<T>(object form, string name) {
+			return (T) form.GetType().GetField(name, BindingFlags.Instance | BindingFlags.NonPublic).GetValue(form);
+		}
+		/// <summary>Ticks a timer of the form within one second of the clock, and returns that time.</summary>
+		public static DateTime Tick(System.Windows.Forms.Timer timer) {
+			DateTime before;
+			do {
+				before = DateTime.Now;
+				typeof(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(timer, new object[] { EventArgs.Empty });
+			} while(DateTime.Now.Second != before.Second);
+			return before;
 		}
 		/// <summary>Shows the controls on a window, which creates them.</summary>
 		public T Show<T>(T control) where T : Control {
@@ -35,9 +64,17 @@ namespace CSharpTests {
 			control.CreateControl();
 			return control;
 		}
+		/// <summary>Shows a program's form as its program does.</summary>
+		public Form Open(Form program) {
+			opened = program;
+			program.Show();
+			return program;
+		}
+		Form opened;
 		public void Dispose() {
 			timer.Dispose();
 			form.Dispose();
+			if(opened != null) opened.Dispose();
 		}
 		/// <summary>Calls a protected event method of a control, as the window system would.</summary>
 		public static void Raise(Control control, string method, EventArgs e) {
