@@ -13,7 +13,7 @@ namespace CSharpTests {
 	/// that opens, and counts them.
 	/// </summary>
 	sealed class Notices : IDisposable {
-		readonly System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer { Interval = 50 };
+		readonly System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer { Interval = 10 };
 		readonly Form form = new Form();
 		public int Count;
 		Action<Form> onShown;

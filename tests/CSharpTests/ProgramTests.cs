@@ -1,5 +1,4 @@
 using System;
-using System.Threading;
 using System.Windows.Forms;
 using Comrade.FreeShapeGauge;
 using Xunit;
@@ -25,11 +24,18 @@ namespace CSharpTests {
 		}
 
 		[Fact]
-		public void DemoSlidersSetTheirPointersAndLabels() {
+		public void DemoSemicircularSliderSetsItsPointer() {
 			using(var n = new Notices()) {
 				Form form = n.Open(new Demo.Form1());
 				Part<FreeShapeSlider>(form, "freeShapeSliderForSemiCircular").Up();
 				Assert.Equal(1m, Part<FreeShapeGauge>(form, "freeShapeGaugeSemiCircularPointer").Value);
+			}
+		}
+
+		[Fact]
+		public void DemoHorizontalSlidersFollowEachOther() {
+			using(var n = new Notices()) {
+				Form form = n.Open(new Demo.Form1());
 				Part<FreeShapeSlider>(form, "freeShapeSliderForHorizontalSolo").Value = 12;
 				Assert.Equal(12m, Part<FreeShapeSlider>(form, "freeShapeSliderForHorizontal").Value);
 				Part<FreeShapeSlider>(form, "freeShapeSliderForHorizontal").Value = 20;
@@ -38,6 +44,13 @@ namespace CSharpTests {
 				Assert.Equal(20m, Part<FreeShapeGauge>(form, "freeShapeGaugeHorizontalBPointer").Value);
 				Assert.Equal("20", Part<Label>(form, "labelForHorizontalAPointerValue").Text);
 				Assert.Equal("20", Part<Label>(form, "labelForHorizontalBPointerValue").Text);
+			}
+		}
+
+		[Fact]
+		public void DemoVerticalSliderSetsItsPointerAndLabel() {
+			using(var n = new Notices()) {
+				Form form = n.Open(new Demo.Form1());
 				Part<FreeShapeSlider>(form, "freeShapeSliderForVertical").Value = 2.57m;
 				Assert.Equal(2.5m, Part<FreeShapeGauge>(form, "freeShapeGaugeVerticalPointer").Value);
 				Assert.Equal(2.5m.ToString("N1"), Part<Label>(form, "labelForVerticalPointerValue").Text);
@@ -45,7 +58,7 @@ namespace CSharpTests {
 		}
 
 		[Fact]
-		public void DemoDialsShowValuesAndCheckBoxesSwitchThem() {
+		public void DemoDialsShowTheirValuesAndTurns() {
 			using(var n = new Notices()) {
 				Form form = n.Open(new Demo.Form1());
 				var dial = Part<FreeShapeDial>(form, "freeShapeDial");
@@ -56,6 +69,15 @@ namespace CSharpTests {
 				jog.Up();
 				Assert.Equal("角度: " + (-175f).ToString(), Part<Label>(form, "labelForJogDialValue").Text);
 				Assert.Equal("移動角度: " + 10f.ToString(), Part<Label>(form, "labelForJogDialTurnAngle").Text);
+			}
+		}
+
+		[Fact]
+		public void DemoCheckBoxesSwitchTheDials() {
+			using(var n = new Notices()) {
+				Form form = n.Open(new Demo.Form1());
+				var dial = Part<FreeShapeDial>(form, "freeShapeDial");
+				var jog = Part<FreeShapeJogDial>(form, "freeShapeJogDial");
 				Part<CheckBox>(form, "checkBoxFitRegionToImage").Checked = false;
 				Assert.False(dial.FitRegionToImage || jog.FitRegionToImage);
 				Assert.Equal(Cursors.Default, dial.Cursor);
@@ -72,13 +94,20 @@ namespace CSharpTests {
 		}
 
 		[Fact]
-		public void DemoClockAndSpinBoxesSetTheHands() {
+		public void DemoClockTimerSetsTheHands() {
 			using(var n = new Notices()) {
 				Form form = n.Open(new Demo.Form1());
 				DateTime now = Tick(Part<System.Windows.Forms.Timer>(form, "timer1"));
 				Assert.Equal(now.Hour % 12, Math.Floor(Part<FreeShapeGauge>(form, "freeShapeGaugeClockHour").Value));
 				Assert.Equal(now.Minute, Math.Floor(Part<FreeShapeGauge>(form, "freeShapeGaugeClockMinute").Value));
 				Assert.Equal(now.Second, Part<FreeShapeGauge>(form, "freeShapeGaugeClockSecond").Value);
+			}
+		}
+
+		[Fact]
+		public void DemoSpinBoxesSetCircularAndDualHands() {
+			using(var n = new Notices()) {
+				Form form = n.Open(new Demo.Form1());
 				Part<NumericUpDown>(form, "numericUpDownForCircular").Value = -12;
 				Assert.Equal(-12m, Part<FreeShapeGauge>(form, "freeShapeGaugeCircularPointer").Value);
 				Part<NumericUpDown>(form, "numericUpDownForDualLeft").Value = 8;

@@ -19,25 +19,42 @@ Public Class ExtraTests
     End Sub
 
     <Fact>
-    Public Sub SpinBoxesSetTheirPointers()
+    Public Sub OldFashionSpinBoxSetsThePointer()
         Using n As New Notices()
             Dim form As Form = n.Show(New Extra.Form1())
             Part(form, "numericUpDownOldFasionPointer").Value = 3
             Assert.Equal(7D, Part(form, "freeShapeGaugeOldFasionPointer").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleSpinBoxesSetThePointers()
+        Using n As New Notices()
+            Dim form As Form = n.Show(New Extra.Form1())
             Part(form, "numericUpDownDoubleLeftPointer").Value = 15
             Assert.Equal(25D, Part(form, "freeShapeGaugeDoubleLeftPointer").Value)
             Part(form, "numericUpDownDoubleRightPointer").Value = 15
             Assert.Equal(15D, Part(form, "freeShapeGaugeDoubleRightPointer").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TripleSpinBoxesSetThePointers()
+        Using n As New Notices()
+            Dim form As Form = n.Show(New Extra.Form1())
             Part(form, "numericUpDownTripleLeftPointer").Value = 20
             Assert.Equal(20D, Part(form, "freeShapeGaugeTripleLeftPointer").Value)
             Part(form, "numericUpDownTripleRightPointer").Value = 20
             Assert.Equal(70D, Part(form, "freeShapeGaugeTripleRightPointer").Value)
             Part(form, "numericUpDownTripleLowerPointer").Value = 1
             Assert.Equal(-1D, Part(form, "freeShapeGaugeTripleLowerPointer").Value)
-            Part(form, "numericUpDownCrossGreenPointer").Value = 30
-            Assert.Equal(30D, Part(form, "freeShapeGaugeCrossGreenPointer").Value)
-            Part(form, "numericUpDownCrossYellowPointer").Value = 30
-            Assert.Equal(40D, Part(form, "freeShapeGaugeCrossYellowPointer").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThermometerAndSemicircleSpinBoxesSetTheGauges()
+        Using n As New Notices()
+            Dim form As Form = n.Show(New Extra.Form1())
             Part(form, "numericUpDownThermometer").Value = 25
             Assert.Equal(25D, Part(form, "freeShapeGaugeThermometerGaugeOff").Value)
             Part(form, "numericUpDownSemicircle").Value = 9
@@ -46,9 +63,13 @@ Public Class ExtraTests
     End Sub
 
     <Fact>
-    Public Sub CrossTabsSwitchTheBasePicture()
+    Public Sub CrossSpinBoxesSetThePointersAndTabsSwitchTheBase()
         Using n As New Notices()
             Dim form As Form = n.Show(New Extra.Form1())
+            Part(form, "numericUpDownCrossGreenPointer").Value = 30
+            Assert.Equal(30D, Part(form, "freeShapeGaugeCrossGreenPointer").Value)
+            Part(form, "numericUpDownCrossYellowPointer").Value = 30
+            Assert.Equal(40D, Part(form, "freeShapeGaugeCrossYellowPointer").Value)
             Part(form, "tabControl1").SelectedTab = Part(form, "tabPageCross")
             Part(form, "tabControlCrossBase").SelectedIndex = 1
             Assert.Same(Part(form, "pictureBoxCrossBaseB").Image, Part(form, "freeShapeGaugeCrossBase").Image)

@@ -10,7 +10,7 @@ Imports System.Threading
 Friend NotInheritable Class Notices
     Implements IDisposable
 
-    Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 50}
+    Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 10}
     Private shown As Form
     Private onShown As Action(Of Form)
 
