@@ -61,7 +61,6 @@ namespace CSharpTests {
 		public T Show<T>(T control) where T : Control {
 			form.Controls.Add(control);
 			form.Show();
-			control.CreateControl();
 			return control;
 		}
 		/// <summary>Shows a program's form as its program does.</summary>
