@@ -634,9 +634,9 @@ namespace Comrade.FreeShapeGauge {
 	// OnXxxx;
 		protected override void OnCreateControl() {
 			SetValue();
-			Common.VerifyValue(this, ZyxCode, ZyxData, this.DesignMode);
 			SetRegions(false);
 			currentRgn = rgns[0];
+			Common.VerifyValue(this, ZyxCode, ZyxData, this.DesignMode);
 			base.OnCreateControl();
 		}
 		protected override void OnSizeChanged(EventArgs e) {

@@ -503,12 +503,12 @@ namespace Comrade.FreeShapeGauge
 		protected override void OnCreateControl()
 		{
 			SetValue();
-			Common.VerifyValue(this, ZyxCode, ZyxData, DesignMode);
 
 			SetRegions(false);
 			// rgns[0] is the Normal region. It starts hit testing before the first paint picks a
 			// region by state.
 			currentRgn = rgns[0];
+			Common.VerifyValue(this, ZyxCode, ZyxData, DesignMode);
 			base.OnCreateControl();
 		}
 

@@ -63,10 +63,12 @@ namespace CSharpTests {
 				Form form = n.Open(new Demo.Form1());
 				var dial = Part<FreeShapeDial>(form, "freeShapeDial");
 				var jog = Part<FreeShapeJogDial>(form, "freeShapeJogDial");
-				dial.Value = 30;
-				Assert.Equal("30", Part<Label>(form, "labelForDial").Text);
+				Part<TabControl>(form, "tabControl1").SelectedTab = Part<TabPage>(form, "DialAndJogDial");
+				Application.DoEvents();
+				Mouse(dial, "OnMouseWheel", 0, 0, 120);
+				Assert.Equal("1", Part<Label>(form, "labelForDial").Text);
 				jog.Value = 175;
-				jog.Up();
+				Mouse(jog, "OnMouseWheel", 0, 0, 120);
 				Assert.Equal("角度: " + (-175f).ToString(), Part<Label>(form, "labelForJogDialValue").Text);
 				Assert.Equal("移動角度: " + 10f.ToString(), Part<Label>(form, "labelForJogDialTurnAngle").Text);
 			}

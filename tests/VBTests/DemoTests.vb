@@ -44,11 +44,13 @@ Public Class DemoTests
     Public Sub DialsShowTheirValuesAndTurns(ByVal type As Type)
         Using n As New Notices()
             Dim form As Form = Show(n, type)
-            Part(form, "freeShapeDial").Value = 30
-            Assert.Equal("30", Part(form, "labelForDial").Text)
+            If type Is GetType(Demo.Form1) Then Part(form, "tabControl1").SelectedTab = Part(form, "DialAndJogDial")
+            Application.DoEvents()
+            Raise(Part(form, "freeShapeDial"), "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 120))
+            Assert.Equal("1", Part(form, "labelForDial").Text)
             Dim jog As Object = Part(form, "freeShapeJogDial")
             jog.Value = 175
-            jog.Up()
+            Raise(jog, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 120))
             Assert.Equal("角度: " & (-175.0F).ToString(), Part(form, "labelForJogDialValue").Text)
             Assert.Equal("移動角度: " & (10.0F).ToString(), Part(form, "labelForJogDialTurnAngle").Text)
         End Using

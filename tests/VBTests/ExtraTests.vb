@@ -82,7 +82,11 @@ Public Class ExtraTests
     Public Sub RotaryDialShowsItsPointerPictureAndFitsRegion()
         Using n As New Notices()
             Dim form As Form = n.Show(New Extra.Form1())
+            Part(form, "tabControl1").SelectedTab = Part(form, "tabPageRotary")
+            Application.DoEvents()
             Dim dial As Object = Part(form, "freeShapeDialRotaryPointer")
+            Raise(dial, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 120))
+            Assert.Same(Part(form, "pictureBoxRotaryPointer120").Image, dial.NormalImage)
             Dim pictures() As String = {"30", "60", "90", "120", "150"}
             For value As Integer = -2 To 2
                 dial.Value = value
