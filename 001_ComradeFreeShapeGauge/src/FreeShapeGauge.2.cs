@@ -294,10 +294,9 @@ namespace Comrade.FreeShapeGauge {
 			}
 			set {
 				maximum = value;
-				// Value is clamped before Minimum is adjusted. If Minimum is then lowered, Value
-				// already lies within the new range.
-				if (Value > value) Value = value;
+				// Minimum is lowered before Value is clamped, so the clamp sees the new range.
 				if (Minimum > value) Minimum = value;
+				if (Value > value) Value = value;
 				Invalidate();
 			}
 		}
@@ -316,10 +315,9 @@ namespace Comrade.FreeShapeGauge {
 			}
 			set {
 				minimum = value;
-				// Mirrors Maximum: Value is raised first, then Maximum is raised to keep Minimum
-				// <= Maximum.
-				if (Value < value) Value = value;
+				// Mirrors Maximum: Maximum is raised first to keep Minimum <= Maximum, then Value.
 				if (Maximum < value) Maximum = value;
+				if (Value < value) Value = value;
 				Invalidate();
 			}
 		}
@@ -359,7 +357,7 @@ namespace Comrade.FreeShapeGauge {
 			}
 		}
 		public bool ShouldSerializeValue() {return _value != 0;}
-		public void ResetValue() {_value = 0;}
+		public void ResetValue() {Value = 0;}
 
 		#region OnCreateControl
 		protected override void OnCreateControl() {

@@ -99,6 +99,7 @@ namespace Comrade.FreeShapeGauge {
 			}
 			brush.TranslateTransform(rc.X, rc.Y);
 			gr.FillRectangle(brush, rc);
+			brush.Dispose();
 		}
 		internal static void TileBitmapDisabled(Graphics gr, Bitmap bmp, Rectangle rc, bool fromTopLeft, Color backColor) {
 			if(gr == null || bmp == null || rc.IsEmpty) return;
@@ -251,6 +252,8 @@ namespace Comrade.FreeShapeGauge {
 		protected override void Dispose(bool disposing) {
 			if (disposing && components != null)
 				components.Dispose();
+			if (disposing)
+				timer.Dispose();
 			base.Dispose(disposing);
 		}
 		void InitializeComponent() {
@@ -476,8 +479,8 @@ namespace Comrade.FreeShapeGauge {
 			get { return this.maximum; }
 			set {
 				this.maximum = value;
-				if(Value > value) Value = value;
 				if(Minimum > value) Minimum = value;
+				if(Value > value) Value = value;
 				Invalidate();
 			}
 		}
@@ -493,8 +496,8 @@ namespace Comrade.FreeShapeGauge {
 			get { return this.minimum; }
 			set {
 				this.minimum = value;
-				if(Value < value) Value = value;
 				if(Maximum < value) Maximum = value;
+				if(Value < value) Value = value;
 				Invalidate();
 			}
 		}
@@ -532,7 +535,7 @@ namespace Comrade.FreeShapeGauge {
 			return (_value != 0);
 		}
 		public void ResetValue() {
-			_value = 0;
+			Value = 0;
 		}
 		[Category("Action")]
 		[Description("連続して増減するときの時間間隔 (ミリ秒単位) を示します。")]
@@ -560,11 +563,12 @@ namespace Comrade.FreeShapeGauge {
 			set { this.downKey = value; }
 		}
 		//
+		// A step below Resolution would be snapped back toward zero, so it takes one Resolution.
 		public void Up() {
-			Value += Increment;
+			Value += Math.Max(Increment, Resolution);
 		}
 		public void Down() {
-			Value -= Increment;
+			Value -= Math.Max(Increment, Resolution);
 		}
 		[Category("Appearance")]
 		[Description("通常時に表示されるイメージです。")]
@@ -649,6 +653,9 @@ namespace Comrade.FreeShapeGauge {
 			base.OnGotFocus(e);
 		}
 		protected override void OnLostFocus(EventArgs e) {
+			// The key-up goes elsewhere once focus moves on, so a key repeat stops here.
+			element = Element.None;
+			timer.Enabled = false;
 			Invalidate();
 			base.OnLostFocus(e);
 		}
@@ -690,6 +697,8 @@ namespace Comrade.FreeShapeGauge {
 				}
 				if(currentRgn != null) {
 					Region rgn = GetRotatedRegion();
+					mousePoint.X = me.X;
+					mousePoint.Y = me.Y;
 					// A press counts only on the pointer's rotated, visible shape.
 					if(rgn.IsVisible(mousePoint)) {
 						// Stores the grab offset, so the pointer turns relative to where it was
@@ -700,6 +709,7 @@ namespace Comrade.FreeShapeGauge {
 						mouseDown = true;
 						Invalidate();
 					}
+					rgn.Dispose();
 				}
 			}
 			base.OnMouseDown(me);
@@ -726,6 +736,7 @@ namespace Comrade.FreeShapeGauge {
 					// Repaints only when the mouse crosses the pointer's edge, which changes the
 					// hover-on-shape result.
 					if(oldState != rgn.IsVisible(mousePoint)) Invalidate();
+					rgn.Dispose();
 				}
 			}
 			base.OnMouseMove(me);
@@ -761,7 +772,9 @@ namespace Comrade.FreeShapeGauge {
 			// Equal limits would divide by zero in the value mapping.
 			if(Maximum == Minimum) return;
 			//
-			State state = Common.GetState(Enabled, mouseDown, GetRotatedRegion(), mousePoint, Focused, mouseHover);
+			State state;
+			using(Region rgn = GetRotatedRegion())
+				state = Common.GetState(Enabled, mouseDown, rgn, mousePoint, Focused, mouseHover);
 			//
 			if(!this.DesignMode)
 				screenValue = (float) ((Value - Minimum) / (Maximum - Minimum)) * (ScreenMaximum - ScreenMinimum) + ScreenMinimum;

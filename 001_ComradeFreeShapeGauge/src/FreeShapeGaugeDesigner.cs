@@ -53,7 +53,11 @@ namespace Comrade.FreeShapeGauge {
 			base.OnMouseDragBegin(x, y);
 		}
 		protected override void OnMouseDragEnd(bool cancel) {
-			if(doDesign) {
+			if(doDesign && cancel) {
+				// A cancelled drag puts back the limits read when it began.
+				pdScreenMinimum.SetValue(Control, screenMinimum);
+				pdScreenMaximum.SetValue(Control, screenMaximum);
+			} else if(doDesign) {
 				switch(screenDesign) {
 					case ScreenDesign.ScreenMaximum:
 						// Commits the limit once more when the drag ends, so the last dragged
@@ -107,11 +111,11 @@ namespace Comrade.FreeShapeGauge {
 					if(screenDesign == ScreenDesign.ScreenMaximum) {
 						// Keeps the maximum within (min, min + 360]. Example: min 0, value -90
 						// becomes 270.
-						for(; screenValue < screenMinimum; screenValue += 360) {}
+						for(; screenValue <= screenMinimum; screenValue += 360) {}
 						for(; screenValue > screenMinimum + 360; screenValue -= 360) {}
 					} else {
 						// Keeps the minimum within [max - 360, max).
-						for(; screenValue > screenMaximum; screenValue -= 360) {}
+						for(; screenValue >= screenMaximum; screenValue -= 360) {}
 						for(; screenValue < screenMaximum - 360; screenValue += 360) {}
 					}
 					//

@@ -40,6 +40,7 @@ namespace Comrade.FreeShapeGauge
 				{
 					components.Dispose();
 				}
+				timer.Dispose();
 			}
 			base.Dispose( disposing );
 		}
@@ -149,6 +150,7 @@ namespace Comrade.FreeShapeGauge
 			// is used in OnPaint, so the hit area and the drawing stay aligned.
 			matrix.RotateAt(Value+0.0001F, Pivot);
 			rotatedRgn.Transform(matrix);
+			matrix.Dispose();
 			return rotatedRgn;
 		}
 
@@ -157,10 +159,10 @@ namespace Comrade.FreeShapeGauge
 			double x = mousePoint.X - Pivot.X;
 			double y = mousePoint.Y - Pivot.Y;
 			double r = Math.Sqrt(x*x + y*y);
-			// Within one pixel of the pivot the direction is unreliable, so 0 is returned, and
-			// TrackMouse treats 0 as "no move".
+			// Within one pixel of the pivot the direction is unreliable, so NaN is returned, and
+			// TrackMouse treats NaN as "no move".
 			if( r < 1.0 ) {
-				return 0;
+				return double.NaN;
 			} else {
 				double th = Math.Asin(y / r);
 				if( x < 0 ) {
@@ -179,7 +181,7 @@ namespace Comrade.FreeShapeGauge
 		private void TrackMouse()
 		{
 			double th = MousePointToDegree();
-			if( th == 0.0 ) return;
+			if( double.IsNaN(th) ) return;
 
 			if( Resolution > 0 ) {
 				if( th > 0 ) {
@@ -406,7 +408,8 @@ namespace Comrade.FreeShapeGauge
 		public void Up()
 		{
 			float oldValue = Value;
-			Value = Value + Increment;
+			// A step below Resolution would be snapped back toward zero, so it takes one Resolution.
+			Value = Value + Math.Max(Increment, Resolution);
 			if( Value != oldValue ) {
 				//正の値
 				float newValue = Value + ((Value < oldValue) ? 360 : 0);
@@ -417,7 +420,7 @@ namespace Comrade.FreeShapeGauge
 		public void Down()
 		{
 			float oldValue = Value;
-			Value = Value - Increment;
+			Value = Value - Math.Max(Increment, Resolution);
 			if( Value != oldValue ) {
 				//負の値
 				float newValue = Value + ((Value > oldValue) ? -360 : 0);
@@ -527,6 +530,9 @@ namespace Comrade.FreeShapeGauge
 
 		protected override void OnLostFocus(System.EventArgs e)
 		{
+			// The key-up goes elsewhere once focus moves on, so a key repeat stops here.
+			element = Element.None;
+			timer.Enabled = false;
 			Invalidate();
 			base.OnLostFocus(e);
 		}
@@ -578,14 +584,16 @@ namespace Comrade.FreeShapeGauge
 				if( Focused == false ) Focus();
 				if( currentRgn != null ) {
 					Region rotatedRgn = GetRotatedRegion();
-					// mousePoint still holds the position from the last move, so the press is
-					// tested where the pointer was last tracked.
+					// The press is tested where it happened.
+					mousePoint.X = me.X;
+					mousePoint.Y = me.Y;
 					if( rotatedRgn.IsVisible(this.mousePoint) ) {
 						element = Element.None;
 						timer.Enabled = false;
 						mouseDown = true;
 						Invalidate();
 					}
+					rotatedRgn.Dispose();
 				}
 			}
 			base.OnMouseDown(me);
@@ -620,6 +628,7 @@ namespace Comrade.FreeShapeGauge
 				if( b1 != rotatedRgn.IsVisible(this.mousePoint) ) {
 					Invalidate();
 				}
+				rotatedRgn.Dispose();
 			}
 			}
 			base.OnMouseMove(me);
@@ -668,8 +677,10 @@ namespace Comrade.FreeShapeGauge
 			}
 
 			// 現在の状態
-			State state = Common.GetState(Enabled, mouseDown, GetRotatedRegion(),
+			Region rotatedRgn = GetRotatedRegion();
+			State state = Common.GetState(Enabled, mouseDown, rotatedRgn,
 				mousePoint, Focused, mouseHover);
+			rotatedRgn.Dispose();
 
 			// 表示イメージ
 			currentBmp = Common.GetBitmap(bmps, state, currentBmp);

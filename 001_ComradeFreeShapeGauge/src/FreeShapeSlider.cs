@@ -77,6 +77,7 @@ namespace Comrade.FreeShapeGauge
 			{
 				if (components != null)
 					components.Dispose();
+				timer.Dispose();
 			}
 			base.Dispose(disposing);
 		}
@@ -251,14 +252,16 @@ namespace Comrade.FreeShapeGauge
 					int x = Math.Min(Math.Max(mousePoint.X, rcBase.Left + rcSlider.Width / 2), rcBase.Right - rcSlider.Width / 2);
 					// Maps the knob centre linearly onto the range. Example: track 200 wide at
 					// Left 0, knob 20, pointer at 100 gives 100 * (100 - 10) / 180 = 50. A track
-					// no wider than the knob divides by zero here.
-					Value = (Maximum - Minimum) * (x - (rcBase.Left + rcSlider.Width / 2)) / (rcBase.Width - rcSlider.Width) + Minimum;
+					// as wide as the knob leaves it no room to move, and Value as it is.
+					if (rcBase.Width != rcSlider.Width)
+						Value = (Maximum - Minimum) * (x - (rcBase.Left + rcSlider.Width / 2)) / (rcBase.Width - rcSlider.Width) + Minimum;
 				}
 				else
 				{
 					int y = Math.Min(Math.Max(mousePoint.Y, rcBase.Top + rcSlider.Height / 2), rcBase.Bottom - rcSlider.Height / 2);
 					// Measured from the bottom, so moving the pointer up increases Value.
-					Value = (Maximum - Minimum) * (rcBase.Bottom - rcSlider.Height / 2 - y) / (rcBase.Height - rcSlider.Height) + Minimum;
+					if (rcBase.Height != rcSlider.Height)
+						Value = (Maximum - Minimum) * (rcBase.Bottom - rcSlider.Height / 2 - y) / (rcBase.Height - rcSlider.Height) + Minimum;
 				}
 			}
 		}
@@ -409,11 +412,10 @@ namespace Comrade.FreeShapeGauge
 			set
 			{
 				maximum = value;
-				// Order matters: maximum is stored first so the Value setter clamps against the
-				// new bound. If Minimum then exceeds it, Minimum is pulled down, which in turn
-				// sets Maximum to the same value again, leaving Minimum equal to Maximum.
-				if (Value > value) Value = value;
+				// Order matters: maximum is stored first, and Minimum is pulled down to it before
+				// Value is clamped, so the Value setter clamps against the new range.
 				if (Minimum > value) Minimum = value;
+				if (Value > value) Value = value;
 				SetRectangles();
 				Invalidate();
 			}
@@ -444,10 +446,10 @@ namespace Comrade.FreeShapeGauge
 			set
 			{
 				minimum = value;
-				// Mirrors the Maximum setter: Value is raised first, then Maximum is pushed up if
-				// needed, so Minimum never ends above Maximum.
-				if (Value < value) Value = value;
+				// Mirrors the Maximum setter: Maximum is pushed up first if needed, so Minimum
+				// never ends above Maximum, then Value is raised.
 				if (Maximum < value) Maximum = value;
+				if (Value < value) Value = value;
 				SetRectangles();
 				Invalidate();
 			}
@@ -522,7 +524,7 @@ namespace Comrade.FreeShapeGauge
 		/// </summary>
 		public void ResetValue()
 		{
-			_value = 0;
+			Value = 0;
 		}
 		#endregion
 
@@ -570,7 +572,8 @@ namespace Comrade.FreeShapeGauge
 		/// </summary>
 		public void Up()
 		{
-			Value += Increment;
+			// A step below Resolution would be snapped back toward zero, so it takes one Resolution.
+			Value += Math.Max(Increment, Resolution);
 		}
 
 		/// <summary>
@@ -578,7 +581,7 @@ namespace Comrade.FreeShapeGauge
 		/// </summary>
 		public void Down()
 		{
-			Value -= Increment;
+			Value -= Math.Max(Increment, Resolution);
 		}
 		#endregion
 
@@ -978,6 +981,9 @@ namespace Comrade.FreeShapeGauge
 		}
 		protected override void OnLostFocus(EventArgs e)
 		{
+			// The key-up goes elsewhere once focus moves on, so a repeat stops here.
+			element = Element.None;
+			timer.Enabled = false;
 			Invalidate();
 			base.OnLostFocus(e);
 		}
@@ -1298,14 +1304,15 @@ namespace Comrade.FreeShapeGauge
 				{
 					rcTempBase.X = rcSlider.Right;
 					rcTempBase.Width = rcUpButton.Left - rcSlider.Right;
-					// The horizontal case switches tempHorizontal to false for the upper tile,
-					// while the vertical case leaves the value set by the lower branch.
+					// The upper tile starts at the up button, as the lower one starts at the down
+					// button: from the right when horizontal, from the top when vertical.
 					tempHorizontal = false;
 				}
 				else
 				{
 					rcTempBase.Y = rcUpButton.Bottom;
 					rcTempBase.Height = rcSlider.Top - rcUpButton.Bottom;
+					tempHorizontal = true;
 				}
 
 				if (!Enabled && DisabledHigherBaseImage == null)

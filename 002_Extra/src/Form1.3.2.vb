@@ -103,9 +103,9 @@ Partial Public Class Form1
         freeShapeGaugeWatchSecondHand.Value = CDec(dateTimeNow.Second)
 
 
-        ' Besides the call at load, the date parts are refreshed only by a tick whose time reads
-        ' exactly 00:00:00.
-        If dateTimeNow.Hour = 0 And dateTimeNow.Minute = 0 And dateTimeNow.Second = 0 Then
+        ' Besides the call at load, the date parts are refreshed by the first tick whose weekday
+        ' differs from the one shown, so a tick that misses 00:00:00 still turns them.
+        If freeShapeGaugeWatchDayHand.Value <> CDec(dateTimeNow.DayOfWeek) Then
             SetWatchDay(dateTimeNow)
         End If
     End Sub

@@ -120,9 +120,9 @@ Partial Public Class Form1
 		' The second hand jumps in whole steps, one per second.
 		freeShapeGaugeWatchSecondHand.Value = CDec(dt.Second)
 
-		' The date changes only if a tick falls inside the 00:00:00 second. If that second is
-		' missed, the date stays until the next midnight.
-		If dt.Hour = 0 And dt.Minute = 0 And dt.Second = 0 Then
+		' The date changes on the first tick whose weekday differs from the one shown, so a
+		' tick that misses the 00:00:00 second still turns it.
+		If freeShapeGaugeWatchDayHand.Value <> CDec(dt.DayOfWeek) Then
 			SetWatchDay(dt)
 		End If
 	End Sub

@@ -1,3 +1,4 @@
+using System;
 using System.Drawing;
 using System.Windows.Forms;
 using Comrade.FreeShapeGauge;
@@ -35,6 +36,14 @@ namespace CSharpTests {
 				Raise(dial, "OnKeyDown", new KeyEventArgs(Keys.Subtract));
 				Assert.True(Pump(() => dial.Value < stopped));
 				Raise(dial, "OnKeyUp", new KeyEventArgs(Keys.Subtract));
+
+				dial.Resolution = 10;
+				dial.Value = 0;
+				dial.Up();
+				Assert.Equal(10m, dial.Value);
+				dial.Minimum = 80;
+				dial.Maximum = 50;
+				Assert.Equal(50m, dial.Value);
 			}
 		}
 
@@ -65,6 +74,12 @@ namespace CSharpTests {
 				Mouse(jog, "OnMouseUp", 10, 50);
 				Assert.Equal(-90f, jog.Value);
 				Assert.Equal(270f, turned);
+
+				Raise(jog, "OnKeyDown", new KeyEventArgs(Keys.Add));
+				Assert.True(Pump(() => jog.Value != -90f));
+				Raise(jog, "OnLostFocus", EventArgs.Empty);
+				float stopped = jog.Value;
+				Assert.False(Pump(() => jog.Value != stopped));
 			}
 		}
 
@@ -81,6 +96,13 @@ namespace CSharpTests {
 			Assert.Equal(-5f, turned);
 			jog.Value = 370;
 			Assert.Equal(10f, jog.Value);
+			jog.Resolution = 10;
+			jog.Value = 0;
+			jog.Up();
+			Assert.Equal(10f, jog.Value);
+			jog.Down();
+			jog.Down();
+			Assert.Equal(-10f, jog.Value);
 		}
 
 		[Fact]

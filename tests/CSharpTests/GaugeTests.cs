@@ -43,6 +43,11 @@ namespace CSharpTests {
 			Assert.Equal(-7m, gauge.Value);
 			gauge.Resolution = -1;
 			Assert.Equal(0.5m, gauge.Resolution);
+			gauge.Minimum = 80;
+			gauge.Maximum = 50;
+			Assert.Equal(50m, gauge.Value);
+			gauge.Minimum = 70;
+			Assert.Equal(70m, gauge.Value);
 		}
 
 		[Fact]

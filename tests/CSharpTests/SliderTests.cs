@@ -1,3 +1,4 @@
+using System;
 using System.Drawing;
 using System.Windows.Forms;
 using Comrade.FreeShapeGauge;
@@ -42,6 +43,12 @@ namespace CSharpTests {
 				Mouse(slider, "OnMouseDown", 10, 10);
 				Assert.True(Pump(() => slider.Value < stopped));
 				Mouse(slider, "OnMouseUp", 10, 10);
+
+				slider.Size = new Size(50, 20);
+				stopped = slider.Value;
+				Mouse(slider, "OnMouseDown", 25, 10);
+				Mouse(slider, "OnMouseUp", 25, 10);
+				Assert.Equal(stopped, slider.Value);
 			}
 		}
 
@@ -58,6 +65,9 @@ namespace CSharpTests {
 				Mouse(slider, "OnMouseDown", 10, 21);
 				Mouse(slider, "OnMouseUp", 10, 21);
 				Assert.Equal(100m, slider.Value);
+				slider.Minimum = 80;
+				slider.Maximum = 50;
+				Assert.Equal(50m, slider.Value);
 			}
 		}
 
@@ -73,6 +83,28 @@ namespace CSharpTests {
 				Raise(slider, "OnKeyDown", new KeyEventArgs(Keys.Add));
 				Assert.True(Pump(() => slider.Value >= 10m));
 				Raise(slider, "OnKeyUp", new KeyEventArgs(Keys.Add));
+
+				Raise(slider, "OnKeyDown", new KeyEventArgs(Keys.Add));
+				Assert.True(Pump(() => slider.Value >= 20m));
+				Raise(slider, "OnLostFocus", EventArgs.Empty);
+				decimal stopped = slider.Value;
+				Assert.False(Pump(() => slider.Value != stopped));
+
+				slider.Resolution = 10;
+				slider.Value = 0;
+				slider.Up();
+				Assert.Equal(10m, slider.Value);
+			}
+		}
+
+		[Fact]
+		public void VerticalTrackPartsTileFromTheirButtons() {
+			using(var n = new Notices()) {
+				FreeShapeSlider slider = NewSlider(n, Orientation.Vertical);
+				slider.NormalLowerBaseImage = new Bitmap(20, 10);
+				slider.NormalHigherBaseImage = Picture(20, 10, new Rectangle(0, 0, 20, 5));
+				slider.Value = 50;
+				Assert.True(IsRed(Paint(slider), 10, 21));
 			}
 		}
 	}
