@@ -31,7 +31,7 @@ Partial Public Class Form1
         ' This is set only after every array slot is assigned, so the guarded tab handler never
         ' sees a partly filled table.
         formLoaded = True
-        ' Shows the date parts at once. Otherwise the timer updates them only at midnight.
+        ' Shows the date parts at once. Otherwise the timer updates them only when the day changes.
         SetWatchDay(DateTime.Now)
     End Sub
     Private Sub numericUpDownOldFasionPointer_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numericUpDownOldFasionPointer.ValueChanged
@@ -103,9 +103,10 @@ Partial Public Class Form1
         freeShapeGaugeWatchSecondHand.Value = CDec(dateTimeNow.Second)
 
 
-        ' Besides the call at load, the date parts are refreshed by the first tick whose weekday
-        ' differs from the one shown, so a tick that misses 00:00:00 still turns them.
-        If freeShapeGaugeWatchDayHand.Value <> CDec(dateTimeNow.DayOfWeek) Then
+        ' Besides the call at load, the date parts are refreshed, once the form is loaded, by the
+        ' first tick whose weekday differs from the one shown, so a tick that misses 00:00:00
+        ' still turns them.
+        If formLoaded And freeShapeGaugeWatchDayHand.Value <> CDec(dateTimeNow.DayOfWeek) Then
             SetWatchDay(dateTimeNow)
         End If
     End Sub

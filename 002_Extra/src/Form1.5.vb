@@ -42,7 +42,7 @@ Partial Public Class Form1
 		' those arrays.
 		formLoaded = True
 
-		' This shows the date once at startup, because the timer only refreshes it at midnight.
+		' This shows the date once at startup; the timer refreshes it when the day changes.
 		SetWatchDay(DateTime.Now)
 	End Sub
 
@@ -120,9 +120,9 @@ Partial Public Class Form1
 		' The second hand jumps in whole steps, one per second.
 		freeShapeGaugeWatchSecondHand.Value = CDec(dt.Second)
 
-		' The date changes on the first tick whose weekday differs from the one shown, so a
-		' tick that misses the 00:00:00 second still turns it.
-		If freeShapeGaugeWatchDayHand.Value <> CDec(dt.DayOfWeek) Then
+		' Once the form is loaded, the date changes on the first tick whose weekday differs from
+		' the one shown, so a tick that misses the 00:00:00 second still turns it.
+		If formLoaded And freeShapeGaugeWatchDayHand.Value <> CDec(dt.DayOfWeek) Then
 			SetWatchDay(dt)
 		End If
 	End Sub
