@@ -20,7 +20,7 @@ namespace Comrade.FreeShapeGauge {
 		GaugeStyle gaugeStyle;
 		float screenMaximum = 100.0f;
 		float screenMinimum;
-		PropertyDescriptor pdPivod;
+		PropertyDescriptor pdPivot;
 		PropertyDescriptor pdScreenMaximum;
 		PropertyDescriptor pdScreenMinimum;
 		PropertyDescriptor pdScreenValue;
@@ -40,7 +40,7 @@ namespace Comrade.FreeShapeGauge {
 			if(screenDesign != ScreenDesign.Default && gaugeStyle != GaugeStyle.Base) {
 				doDesign = true;
 				//
-				pdPivod = pdc.Find("Pivot", false);
+				pdPivot = pdc.Find("Pivot", false);
 				pdScreenMaximum = pdc.Find("ScreenMaximum", false);
 				pdScreenMinimum = pdc.Find("ScreenMinimum", false);
 				pdScreenValue = pdc.Find("ScreenValue", false);
@@ -86,13 +86,13 @@ namespace Comrade.FreeShapeGauge {
 			mousePoint.Y = Math.Max(0, Math.Min(mousePoint.Y, Control.Height));
 			//
 			if(screenDesign == ScreenDesign.Pivot) {
-				pdPivod.SetValue(Control, mousePoint);
+				pdPivot.SetValue(Control, mousePoint);
 				return;
 			}
 			//
 			switch(gaugeStyle) {
 				case GaugeStyle.Circular: {
-					Point pv = (Point) pdPivod.GetValue(Control);
+					Point pv = (Point) pdPivot.GetValue(Control);
 					//
 					double w1 = mousePoint.X - pv.X;
 					double h1 = mousePoint.Y - pv.Y;
