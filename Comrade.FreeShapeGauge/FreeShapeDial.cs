@@ -314,7 +314,7 @@ namespace Comrade.FreeShapeGauge {
 		}
 		Region GetRotatedRegion() {
 			// With no image region, the whole client rectangle is the hit area.
-			Region rgn = (currentRgn == null) ? new Region(ClientRectangle) : (Region) currentRgn.Clone();
+			Region rgn = (currentRgn == null) ? new Region(ClientRectangle) : currentRgn.Clone();
 			using(Matrix m = new Matrix()) {
 				m.RotateAt(this.ScreenValue + Common.adjustAngle, Pivot);
 				rgn.Transform(m);
@@ -517,8 +517,7 @@ namespace Comrade.FreeShapeGauge {
 					// 7.3 with Resolution 0.5 gives 7.0. Zero turns snapping off.
 					value -= value % Resolution;
 					//
-					double valueDouble = (double) value;
-					value = (decimal) valueDouble;
+					value = (decimal) (double) value;
 				}
 				//
 				if(value > Maximum) value = Maximum;
@@ -781,7 +780,7 @@ namespace Comrade.FreeShapeGauge {
 			//
 			currentBmp = Common.GetBitmap(bmps, state, currentBmp);
 			// currentRgn holds a copy, separate from the region stored in the array.
-			currentRgn = ((Region) Common.GetRegion(rgns, state, currentRgn).Clone());
+			currentRgn = Common.GetRegion(rgns, state, currentRgn).Clone();
 			//
 			if(FitRegionToImage) {
 				// Clips the control to the rotated pointer shape; when fitting is off, any earlier

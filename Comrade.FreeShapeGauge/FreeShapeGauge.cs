@@ -342,8 +342,7 @@ namespace Comrade.FreeShapeGauge {
 					value -= value % Resolution;
 					// The decimal-to-double-to-decimal round trip keeps at most about 15
 					// significant digits, so stored values may lose precision beyond that.
-					double valueDbl = (double)value;
-					value = (decimal)valueDbl;
+					value = (decimal)(double)value;
 				}
 
 				if (value > Maximum) value = Maximum;
@@ -400,14 +399,14 @@ namespace Comrade.FreeShapeGauge {
 						System.Drawing.Drawing2D.Matrix matrix = new System.Drawing.Drawing2D.Matrix();
 						// The same angle and pivot as the drawing transform are used, so the
 						// clipped region lines up with the rotated image.
-						matrix.RotateAt(ScreenValue + 0.0001F, Pivot);
+						matrix.RotateAt(ScreenValue + Common.adjustAngle, Pivot);
 						region.Transform(matrix);
 					}
 
 					// Translating to the pivot and drawing at -Pivot makes the rotation turn the
 					// image about Pivot rather than about the control origin.
 					pe.Graphics.TranslateTransform(Pivot.X, Pivot.Y);
-					pe.Graphics.RotateTransform(ScreenValue + 0.0001f);
+					pe.Graphics.RotateTransform(ScreenValue + Common.adjustAngle);
 					if (Enabled) {
 						pe.Graphics.DrawImage(Image, -Pivot.X, -Pivot.Y, Image.Width, Image.Height);
 					}

@@ -148,7 +148,7 @@ namespace Comrade.FreeShapeGauge
 			System.Drawing.Drawing2D.Matrix matrix = new System.Drawing.Drawing2D.Matrix();
 			// The tiny offset keeps the angle from being an exact multiple of 90. The same offset
 			// is used in OnPaint, so the hit area and the drawing stay aligned.
-			matrix.RotateAt(Value+0.0001F, Pivot);
+			matrix.RotateAt(Value+Common.adjustAngle, Pivot);
 			rotatedRgn.Transform(matrix);
 			matrix.Dispose();
 			return rotatedRgn;
@@ -191,7 +191,7 @@ namespace Comrade.FreeShapeGauge
 					// % keeps the sign of the dividend, so the angle is made positive before
 					// truncating. This snaps toward zero on both sides: -7.5 with Resolution 5
 					// becomes -5.
-					th = th - (th % (double)Resolution);
+					th = th - (th % Resolution);
 					th = -th;
 				}
 			}
@@ -694,7 +694,7 @@ namespace Comrade.FreeShapeGauge
 
 			pe.Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality;
 			pe.Graphics.TranslateTransform(Pivot.X, Pivot.Y);
-			pe.Graphics.RotateTransform(Value+0.0001F);
+			pe.Graphics.RotateTransform(Value+Common.adjustAngle);
 
 			// -180 <= angle <= 180
 
@@ -716,7 +716,7 @@ namespace Comrade.FreeShapeGauge
 				deltaX = t*(float)Math.Cos(radian); 
 				deltaY = t*(float)Math.Sin(radian); 
 				pe.Graphics.TranslateTransform(deltaX, -deltaY);
-				pe.Graphics.RotateTransform(-(Value+0.0001F));
+				pe.Graphics.RotateTransform(-(Value+Common.adjustAngle));
 			}
 
 			if( Enabled ) {

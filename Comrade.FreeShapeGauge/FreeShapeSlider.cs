@@ -1270,7 +1270,7 @@ namespace Comrade.FreeShapeGauge
 			}
 
 			rcTempBase = rcBase;
-			bool tempHorizontal = true;
+			bool fromTopLeft = true;
 			// The part below the knob is tiled only when it is non-empty, that is, when Value is
 			// above Minimum.
 			if (NormalLowerBaseImage != null && Value > Minimum)
@@ -1283,18 +1283,18 @@ namespace Comrade.FreeShapeGauge
 				{
 					rcTempBase.Y = rcSlider.Bottom;
 					rcTempBase.Height = rcDownButton.Top - rcSlider.Bottom;
-					tempHorizontal = false;
+					fromTopLeft = false;
 				}
 
 				if (!Enabled && DisabledLowerBaseImage == null)
 				{
-					Common.TileBitmapDisabled(pe.Graphics, NormalLowerBaseImage, rcTempBase, tempHorizontal, BackColor);
+					Common.TileBitmapDisabled(pe.Graphics, NormalLowerBaseImage, rcTempBase, fromTopLeft, BackColor);
 				}
 				else
 				{
 					Common.TileBitmap(pe.Graphics, Enabled
 						? (Focused && FocusedLowerBaseImage != null ? FocusedLowerBaseImage : NormalLowerBaseImage) : DisabledLowerBaseImage,
-						rcTempBase, tempHorizontal);
+						rcTempBase, fromTopLeft);
 				}
 			}
 
@@ -1306,30 +1306,30 @@ namespace Comrade.FreeShapeGauge
 					rcTempBase.Width = rcUpButton.Left - rcSlider.Right;
 					// The upper tile starts at the up button, as the lower one starts at the down
 					// button: from the right when horizontal, from the top when vertical.
-					tempHorizontal = false;
+					fromTopLeft = false;
 				}
 				else
 				{
 					rcTempBase.Y = rcUpButton.Bottom;
 					rcTempBase.Height = rcSlider.Top - rcUpButton.Bottom;
-					tempHorizontal = true;
+					fromTopLeft = true;
 				}
 
 				if (!Enabled && DisabledHigherBaseImage == null)
 				{
-					Common.TileBitmapDisabled(pe.Graphics, NormalHigherBaseImage, rcTempBase, tempHorizontal, BackColor);
+					Common.TileBitmapDisabled(pe.Graphics, NormalHigherBaseImage, rcTempBase, fromTopLeft, BackColor);
 				}
 				else
 				{
 					Common.TileBitmap(pe.Graphics, Enabled
 						? (Focused && FocusedHigherBaseImage != null ? FocusedHigherBaseImage : NormalHigherBaseImage) : DisabledHigherBaseImage,
-						rcTempBase, tempHorizontal);
+						rcTempBase, fromTopLeft);
 				}
 			}
 			// アップボタンの描画
 			if (UseButtons)
 			{
-				Bitmap img = Common.GetBitmap(bmpsUpButton, stateUpButton, null) as Bitmap;
+				Bitmap img = Common.GetBitmap(bmpsUpButton, stateUpButton, null);
 				if (img == null)
 				{
 					ScrollButton scrollButton = Orientation == Orientation.Horizontal ? ScrollButton.Right : ScrollButton.Up;
@@ -1348,7 +1348,7 @@ namespace Comrade.FreeShapeGauge
 				}
 
 				// ダウンボタンの描画
-				img = Common.GetBitmap(bmpsDownButton, stateDownButton, null) as Bitmap;
+				img = Common.GetBitmap(bmpsDownButton, stateDownButton, null);
 				if (img == null)
 				{
 					ScrollButton scrollButton = Orientation == Orientation.Horizontal ? ScrollButton.Left : ScrollButton.Down;
@@ -1366,7 +1366,7 @@ namespace Comrade.FreeShapeGauge
 			}
 
 			// スライダの描画
-			Bitmap bitmap = Common.GetBitmap(bmpsSlider, stateSlider, null) as Bitmap;
+			Bitmap bitmap = Common.GetBitmap(bmpsSlider, stateSlider, null);
 			if (bitmap == null)
 			{
 				ButtonState buttonState = Enabled ? ButtonState.Normal : ButtonState.Inactive;
