@@ -5,7 +5,7 @@ using Xunit;
 using static CSharpTests.Notices;
 
 namespace CSharpTests {
-	/// <summary>The C# demo (004_Demo) and the C# start of the Sample program (003_Sample).</summary>
+	/// <summary>The C# demo and the C# start of the Sample program (Project1).</summary>
 	public class ProgramTests {
 		static readonly Action DemoMain = () => typeof(Demo.Form1).GetMethod("Main", System.Reflection.BindingFlags.Static | System.Reflection.BindingFlags.NonPublic).Invoke(null, null);
 

@@ -1,6 +1,6 @@
 Imports VBTests.Notices
 
-''' <summary>The VB demo (004_Demo) and the Sample program share most of their parts; both are tested here.</summary>
+''' <summary>The VB demo and the Sample program share most of their parts; both are tested here.</summary>
 Public Class DemoTests
 
     <Fact>
