@@ -1,6 +1,0 @@
-Namespace Demo
-Partial Public Class Form1
-	Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
