@@ -131,7 +131,7 @@ namespace Demo
             this.labelSliderForVerticalUpButton = new System.Windows.Forms.Label();
             this.labelSliderForVertical = new System.Windows.Forms.Label();
             this.labelSliderForVerticalDownButton = new System.Windows.Forms.Label();
-            this.lBaseabelVertical = new System.Windows.Forms.Label();
+            this.labelVerticalBase = new System.Windows.Forms.Label();
             this.labelVerticalPointer = new System.Windows.Forms.Label();
             this.labelVerticalFrame = new System.Windows.Forms.Label();
             this.pictureBoxSliderSliderBaseForVertical = new System.Windows.Forms.PictureBox();
@@ -1456,7 +1456,7 @@ namespace Demo
             this.VerticalGaugeAndSlider.Controls.Add(this.labelSliderForVerticalUpButton);
             this.VerticalGaugeAndSlider.Controls.Add(this.labelSliderForVertical);
             this.VerticalGaugeAndSlider.Controls.Add(this.labelSliderForVerticalDownButton);
-            this.VerticalGaugeAndSlider.Controls.Add(this.lBaseabelVertical);
+            this.VerticalGaugeAndSlider.Controls.Add(this.labelVerticalBase);
             this.VerticalGaugeAndSlider.Controls.Add(this.labelVerticalPointer);
             this.VerticalGaugeAndSlider.Controls.Add(this.labelVerticalFrame);
             this.VerticalGaugeAndSlider.Controls.Add(this.pictureBoxSliderSliderBaseForVertical);
@@ -1670,14 +1670,14 @@ namespace Demo
             this.labelSliderForVerticalDownButton.TabIndex = 14;
             this.labelSliderForVerticalDownButton.Text = "DownButton";
             // 
-            // lBaseabelVertical
+            // labelVerticalBase
             // 
-            this.lBaseabelVertical.AutoSize = true;
-            this.lBaseabelVertical.Location = new System.Drawing.Point(32, 16);
-            this.lBaseabelVertical.Name = "lBaseabelVertical";
-            this.lBaseabelVertical.Size = new System.Drawing.Size(30, 15);
-            this.lBaseabelVertical.TabIndex = 0;
-            this.lBaseabelVertical.Text = "Base";
+            this.labelVerticalBase.AutoSize = true;
+            this.labelVerticalBase.Location = new System.Drawing.Point(32, 16);
+            this.labelVerticalBase.Name = "labelVerticalBase";
+            this.labelVerticalBase.Size = new System.Drawing.Size(30, 15);
+            this.labelVerticalBase.TabIndex = 0;
+            this.labelVerticalBase.Text = "Base";
             // 
             // labelVerticalPointer
             // 

@@ -110,7 +110,7 @@ Partial Public Class Form1
         Me.pictureBoxVerticalFrame = New System.Windows.Forms.PictureBox()
         Me.pictureBoxVerticalPointer = New System.Windows.Forms.PictureBox()
         Me.pictureBoxVerticalBase = New System.Windows.Forms.PictureBox()
-        Me.lBaseabelVertical = New System.Windows.Forms.Label()
+        Me.labelVerticalBase = New System.Windows.Forms.Label()
         Me.labelVerticalPointer = New System.Windows.Forms.Label()
         Me.labelVerticalFrame = New System.Windows.Forms.Label()
         Me.freeShapeSliderForVertical = New Comrade.FreeShapeGauge.FreeShapeSlider()
@@ -1463,7 +1463,7 @@ Partial Public Class Form1
         Me.VerticalGaugeAndSlider.Controls.Add(Me.pictureBoxVerticalFrame)
         Me.VerticalGaugeAndSlider.Controls.Add(Me.pictureBoxVerticalPointer)
         Me.VerticalGaugeAndSlider.Controls.Add(Me.pictureBoxVerticalBase)
-        Me.VerticalGaugeAndSlider.Controls.Add(Me.lBaseabelVertical)
+        Me.VerticalGaugeAndSlider.Controls.Add(Me.labelVerticalBase)
         Me.VerticalGaugeAndSlider.Controls.Add(Me.labelVerticalPointer)
         Me.VerticalGaugeAndSlider.Controls.Add(Me.labelVerticalFrame)
         Me.VerticalGaugeAndSlider.Controls.Add(Me.freeShapeSliderForVertical)
@@ -1528,14 +1528,14 @@ Partial Public Class Form1
         Me.pictureBoxVerticalBase.TabIndex = 22
         Me.pictureBoxVerticalBase.TabStop = False
         '
-        'lBaseabelVertical
+        'labelVerticalBase
         '
-        Me.lBaseabelVertical.AutoSize = True
-        Me.lBaseabelVertical.Location = New System.Drawing.Point(32, 16)
-        Me.lBaseabelVertical.Name = "lBaseabelVertical"
-        Me.lBaseabelVertical.Size = New System.Drawing.Size(31, 12)
-        Me.lBaseabelVertical.TabIndex = 0
-        Me.lBaseabelVertical.Text = "Base"
+        Me.labelVerticalBase.AutoSize = True
+        Me.labelVerticalBase.Location = New System.Drawing.Point(32, 16)
+        Me.labelVerticalBase.Name = "labelVerticalBase"
+        Me.labelVerticalBase.Size = New System.Drawing.Size(31, 12)
+        Me.labelVerticalBase.TabIndex = 0
+        Me.labelVerticalBase.Text = "Base"
         '
         'labelVerticalPointer
         '

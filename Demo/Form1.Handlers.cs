@@ -53,10 +53,10 @@ namespace Demo
 
     private void checkBoxFitRegionToImage_CheckedChanged(object sender, EventArgs e)
     {
-      bool check = checkBoxFitRegionToImage.Checked;
-      var cursor = check ? Cursors.Hand : Cursors.Default;
-      freeShapeDial.FitRegionToImage = check;
-      freeShapeJogDial.FitRegionToImage = check;
+      bool toFit = checkBoxFitRegionToImage.Checked;
+      var cursor = toFit ? Cursors.Hand : Cursors.Default;
+      freeShapeDial.FitRegionToImage = toFit;
+      freeShapeJogDial.FitRegionToImage = toFit;
       freeShapeDial.Cursor = cursor;
       freeShapeJogDial.Cursor = cursor;
     }

@@ -85,7 +85,6 @@ Partial Public Class Form1
     '時計の針である。
     Private Sub timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer1.Tick
         Dim now As DateTime = DateTime.Now
-        now = DateTime.Now
         ' The hour hand moves between hours. Mod 12 folds 0–23 onto 0–11, so both noon and
         ' midnight give 0. Because "/" divides as Double, 14:30 gives 2 + 0.5 = 2.5.
         freeShapeGaugeClockHour.Value = CDec(now.Hour Mod 12 + (now.Minute / 60))

@@ -144,7 +144,7 @@ namespace Demo{
 		private System.Windows.Forms.Label labelSliderForVerticalUpButton;
 		private System.Windows.Forms.Label labelSliderForVertical;
 		private System.Windows.Forms.Label labelSliderForVerticalDownButton;
-		private System.Windows.Forms.Label lBaseabelVertical;
+		private System.Windows.Forms.Label labelVerticalBase;
 		private System.Windows.Forms.Label labelVerticalPointer;
 		private System.Windows.Forms.Label labelVerticalFrame;
 		private System.Windows.Forms.PictureBox pictureBoxSliderSliderBaseForVertical;

@@ -145,7 +145,7 @@ Partial Public Class Form1
     Friend WithEvents labelSliderForVerticalUpButton As System.Windows.Forms.Label
     Friend WithEvents labelSliderForVertical As System.Windows.Forms.Label
     Friend WithEvents labelSliderForVerticalDownButton As System.Windows.Forms.Label
-    Friend WithEvents lBaseabelVertical As System.Windows.Forms.Label
+    Friend WithEvents labelVerticalBase As System.Windows.Forms.Label
     Friend WithEvents labelVerticalPointer As System.Windows.Forms.Label
     Friend WithEvents labelVerticalFrame As System.Windows.Forms.Label
     Friend WithEvents pictureBoxSliderSliderBaseForVertical As System.Windows.Forms.PictureBox
