@@ -35,11 +35,11 @@ Partial Public Class Form1
 
     Private Sub comboBoxResolution_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboBoxResolution.SelectedIndexChanged
 
-        Dim num As Integer = Convert.ToInt32(Me.comboBoxResolution.SelectedItem)
-        Me.freeShapeSliderForSemiCircular.Resolution = num
-        Me.freeShapeSliderForSemiCircular.Increment = num
-        Me.freeShapeDial.Resolution = num
-        Me.freeShapeDial.Increment = num
+        Dim resolution As Integer = Convert.ToInt32(Me.comboBoxResolution.SelectedItem)
+        Me.freeShapeSliderForSemiCircular.Resolution = resolution
+        Me.freeShapeSliderForSemiCircular.Increment = resolution
+        Me.freeShapeDial.Resolution = resolution
+        Me.freeShapeDial.Increment = resolution
 
     End Sub
 
@@ -92,8 +92,8 @@ Partial Public Class Form1
             ' The result is ten times revolutions per second. For example, 720 degrees over
             ' 5,000,000 ticks gives 720 × 10,000,000 / 36 / 5,000,000 = 40, so the slider gets
             ' 4.
-            Dim temp As Double = (Me.angle * 10000000) / 36 / dTicks
-            Me.freeShapeSliderForVertical.Value = Math.Min(temp / 10, 60)
+            Dim revolutionsPerSecondTimes10 As Double = (Me.angle * TimeSpan.TicksPerSecond) / 36 / dTicks
+            Me.freeShapeSliderForVertical.Value = Math.Min(revolutionsPerSecondTimes10 / 10, 60)
             ticks = newTicks
             angle = 0
         End If
@@ -154,7 +154,6 @@ Partial Public Class Form1
     Private Sub timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer1.Tick
 
         Dim dt As DateTime = DateTime.Now
-        dt = Date.Now
 
         ' Fractional hours, for example 14:30 gives 2.5 on the 0 to 12 scale.
         freeShapeGaugeClockHour.Value = CDec(dt.Hour Mod 12 + dt.Minute / 60)
